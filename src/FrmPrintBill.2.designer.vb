@@ -1,0 +1,63 @@
+Partial Class FrmPrintBill
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PnlTitle As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents LblEch As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LblMnt As System.Windows.Forms.Label
+    Friend WithEvents BtnPrint As System.Windows.Forms.Button
+    Friend WithEvents CmbAgency As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents TxtMontantLetter As System.Windows.Forms.Label
+    Friend WithEvents TxtMontant As System.Windows.Forms.TextBox
+    Friend WithEvents PrintBill As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LblUsername As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LblRole As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TxtTitle As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TxtCopyright As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CmdSettings As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdUsers As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdAgency As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CmdBill As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents PrintBillDataSet As PrintBill.PrintBillDataSet
+    Friend WithEvents TblAgencyBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblAgencyTableAdapter As PrintBill.PrintBillDataSetTableAdapters.TblAgencyTableAdapter
+    Friend WithEvents BtnPreviewBill As System.Windows.Forms.Button
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CmdAbout As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PicBeta As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LinkActivate As System.Windows.Forms.LinkLabel
+    Friend WithEvents PicBetaActivation As System.Windows.Forms.PictureBox
+    Friend WithEvents TxtComment As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents PicPanelTitle As System.Windows.Forms.PictureBox
+    Friend WithEvents DTPEch As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CmbTier As System.Windows.Forms.ComboBox
+    Friend WithEvents LblBenifClt As System.Windows.Forms.Label
+    Friend WithEvents TblTierBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblTierTableAdapter As PrintBill.PrintBillDataSetTableAdapters.TblTierTableAdapter
+    Friend WithEvents CmdTiers As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TxtDelai As System.Windows.Forms.TextBox
+    Friend WithEvents LblDelai As System.Windows.Forms.Label
+    Friend WithEvents DTPDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents MultiBillRB As System.Windows.Forms.RadioButton
+    Friend WithEvents SingleBillRB As System.Windows.Forms.RadioButton
+    Friend WithEvents LblPeriodicity As System.Windows.Forms.Label
+    Friend WithEvents TxtNbrEch As System.Windows.Forms.TextBox
+    Friend WithEvents LblNbrEch As System.Windows.Forms.Label
+
+End Class
