@@ -57,6 +57,15 @@ Public Class FrmAdmin
     Private Sub LinkProductKey_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkProductKey.LinkClicked
         Try
             Dim str_product_key As String = InputBox("SVP insérer la clé de produit", "")
+            Apply_Product_Key(str_product_key)
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Applies a product key with the rule of the "Clé de produit" link; FrmActivation calls it too.
+    ''' </summary>
+    Public Sub Apply_Product_Key(ByVal str_product_key As String)
+        Try
 
             Dim g As String = Nothing
             ' InputBox returns "" on Cancel, so Cancel leaves without a message.

@@ -9,6 +9,7 @@ Partial Public Class FrmDownloader
     Private WithEvents downloader As New FileDownloader(False)
 
     Public Sub btnStart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnStart.Click
+        If My.Settings.str_link_update <> "" Then txtFilesToDownload.Text = My.Settings.str_link_update
         If My.Settings.auto_update = Nothing Then
             If (System.IO.Directory.Exists(My.Settings.str_startup_path)) Then
             Else

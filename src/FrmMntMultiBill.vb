@@ -151,6 +151,6 @@ Public Class FrmMntMultiBill
     End Sub
 
     Private Sub LinkCalc_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkCalc.LinkClicked
-        calculatrices.ShowDialog()
+        Calculatrice.ShowDialog()
     End Sub
 End Class

@@ -320,7 +320,7 @@ Partial Public Class FrmPrintBill
     End Sub
 
     Private Sub CmdAbout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdAbout.Click
-        FrmAbout.ShowDialog()
+        Apropos.ShowDialog()
     End Sub
 
     Private Sub LinkActivate_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkActivate.LinkClicked

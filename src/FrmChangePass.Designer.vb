@@ -1,0 +1,213 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmChangePass
+    Inherits System.Windows.Forms.Form
+
+    'Form remplace la méthode Dispose pour nettoyer la liste des composants.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requise par le Concepteur Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
+    'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
+    'Ne la modifiez pas à l'aide de l'éditeur de code.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.TxtOldPassword = New System.Windows.Forms.TextBox()
+        Me.LblOldPassword = New System.Windows.Forms.Label()
+        Me.TxtNewPassword = New System.Windows.Forms.TextBox()
+        Me.LblNewPassword = New System.Windows.Forms.Label()
+        Me.TxtConfirmPassword = New System.Windows.Forms.TextBox()
+        Me.LblConfirmPassword = New System.Windows.Forms.Label()
+        Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.CmdCancel = New CloudToolkitN6.CloudDesktopButton()
+        Me.CmdSave = New CloudToolkitN6.CloudDesktopButton()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.BackColor = System.Drawing.Color.Transparent
+        Me.GroupBox2.Controls.Add(Me.TxtOldPassword)
+        Me.GroupBox2.Controls.Add(Me.LblOldPassword)
+        Me.GroupBox2.Controls.Add(Me.TxtNewPassword)
+        Me.GroupBox2.Controls.Add(Me.LblNewPassword)
+        Me.GroupBox2.Controls.Add(Me.TxtConfirmPassword)
+        Me.GroupBox2.Controls.Add(Me.LblConfirmPassword)
+        Me.GroupBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox2.ForeColor = System.Drawing.Color.White
+        Me.GroupBox2.Location = New System.Drawing.Point(12, 7)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(437, 105)
+        Me.GroupBox2.TabIndex = 680
+        Me.GroupBox2.TabStop = False
+        '
+        'TxtOldPassword
+        '
+        Me.TxtOldPassword.BackColor = System.Drawing.Color.White
+        Me.TxtOldPassword.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TxtOldPassword.ForeColor = System.Drawing.Color.Black
+        Me.TxtOldPassword.Location = New System.Drawing.Point(137, 17)
+        Me.TxtOldPassword.MaxLength = 25
+        Me.TxtOldPassword.Name = "TxtOldPassword"
+        Me.TxtOldPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.TxtOldPassword.Size = New System.Drawing.Size(270, 22)
+        Me.TxtOldPassword.TabIndex = 1
+        Me.TxtOldPassword.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LblOldPassword
+        '
+        Me.LblOldPassword.AutoSize = True
+        Me.LblOldPassword.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblOldPassword.ForeColor = System.Drawing.Color.Black
+        Me.LblOldPassword.Location = New System.Drawing.Point(6, 20)
+        Me.LblOldPassword.Name = "LblOldPassword"
+        Me.LblOldPassword.Size = New System.Drawing.Size(118, 14)
+        Me.LblOldPassword.TabIndex = 23
+        Me.LblOldPassword.Text = "Mot de passe &actuel"
+        '
+        'TxtNewPassword
+        '
+        Me.TxtNewPassword.BackColor = System.Drawing.Color.White
+        Me.TxtNewPassword.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TxtNewPassword.ForeColor = System.Drawing.Color.Black
+        Me.TxtNewPassword.Location = New System.Drawing.Point(137, 45)
+        Me.TxtNewPassword.MaxLength = 25
+        Me.TxtNewPassword.Name = "TxtNewPassword"
+        Me.TxtNewPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.TxtNewPassword.Size = New System.Drawing.Size(270, 22)
+        Me.TxtNewPassword.TabIndex = 2
+        Me.TxtNewPassword.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LblNewPassword
+        '
+        Me.LblNewPassword.AutoSize = True
+        Me.LblNewPassword.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblNewPassword.ForeColor = System.Drawing.Color.Black
+        Me.LblNewPassword.Location = New System.Drawing.Point(6, 48)
+        Me.LblNewPassword.Name = "LblNewPassword"
+        Me.LblNewPassword.Size = New System.Drawing.Size(126, 14)
+        Me.LblNewPassword.TabIndex = 24
+        Me.LblNewPassword.Text = "&Nouveau mot de passe"
+        '
+        'TxtConfirmPassword
+        '
+        Me.TxtConfirmPassword.BackColor = System.Drawing.Color.White
+        Me.TxtConfirmPassword.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TxtConfirmPassword.ForeColor = System.Drawing.Color.Black
+        Me.TxtConfirmPassword.Location = New System.Drawing.Point(137, 73)
+        Me.TxtConfirmPassword.MaxLength = 25
+        Me.TxtConfirmPassword.Name = "TxtConfirmPassword"
+        Me.TxtConfirmPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.TxtConfirmPassword.Size = New System.Drawing.Size(270, 22)
+        Me.TxtConfirmPassword.TabIndex = 3
+        Me.TxtConfirmPassword.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'LblConfirmPassword
+        '
+        Me.LblConfirmPassword.AutoSize = True
+        Me.LblConfirmPassword.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblConfirmPassword.ForeColor = System.Drawing.Color.Black
+        Me.LblConfirmPassword.Location = New System.Drawing.Point(6, 76)
+        Me.LblConfirmPassword.Name = "LblConfirmPassword"
+        Me.LblConfirmPassword.Size = New System.Drawing.Size(58, 14)
+        Me.LblConfirmPassword.TabIndex = 25
+        Me.LblConfirmPassword.Text = "&Confirmer"
+        '
+        'ErrorProvider1
+        '
+        Me.ErrorProvider1.ContainerControl = Me
+        '
+        'CmdCancel
+        '
+        Me.CmdCancel.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.CmdCancel.AnimationSpeed = 5
+        Me.CmdCancel.BackColor = System.Drawing.Color.Transparent
+        Me.CmdCancel.BackgroundOpacity = 100
+        Me.CmdCancel.BackgroundOpacity_MouseDown = 250
+        Me.CmdCancel.BorderColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CmdCancel.BorderOpacity = 170
+        Me.CmdCancel.BorderWidth = 3
+        Me.CmdCancel.ControlText = "Annuler"
+        Me.CmdCancel.CornerRadius = 20
+        Me.CmdCancel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CmdCancel.DrawBlackTextBackground = True
+        Me.CmdCancel.FillColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CmdCancel.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CmdCancel.ForeColor = System.Drawing.Color.Black
+        Me.CmdCancel.Icon = My.Resources.Resources.exit64
+        Me.CmdCancel.Location = New System.Drawing.Point(236, 121)
+        Me.CmdCancel.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.CmdCancel.Name = "CmdCancel"
+        Me.CmdCancel.Size = New System.Drawing.Size(96, 96)
+        Me.CmdCancel.TabIndex = 6
+        '
+        'CmdSave
+        '
+        Me.CmdSave.Anchor = System.Windows.Forms.AnchorStyles.Left
+        Me.CmdSave.AnimationSpeed = 5
+        Me.CmdSave.BackColor = System.Drawing.Color.Transparent
+        Me.CmdSave.BackgroundOpacity = 100
+        Me.CmdSave.BackgroundOpacity_MouseDown = 250
+        Me.CmdSave.BorderColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CmdSave.BorderOpacity = 170
+        Me.CmdSave.BorderWidth = 3
+        Me.CmdSave.ControlText = "Enregistrer"
+        Me.CmdSave.CornerRadius = 20
+        Me.CmdSave.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CmdSave.DrawBlackTextBackground = True
+        Me.CmdSave.FillColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.CmdSave.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CmdSave.ForeColor = System.Drawing.Color.Black
+        Me.CmdSave.Icon = My.Resources.Resources.valider64
+        Me.CmdSave.Location = New System.Drawing.Point(132, 121)
+        Me.CmdSave.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.CmdSave.Name = "CmdSave"
+        Me.CmdSave.Size = New System.Drawing.Size(96, 96)
+        Me.CmdSave.TabIndex = 5
+        '
+        'FrmChangePass
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(463, 226)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.CmdCancel)
+        Me.Controls.Add(Me.CmdSave)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "FrmChangePass"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Changer le mot de passe"
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TxtOldPassword As System.Windows.Forms.TextBox
+    Friend WithEvents LblOldPassword As System.Windows.Forms.Label
+    Friend WithEvents TxtNewPassword As System.Windows.Forms.TextBox
+    Friend WithEvents LblNewPassword As System.Windows.Forms.Label
+    Friend WithEvents TxtConfirmPassword As System.Windows.Forms.TextBox
+    Friend WithEvents LblConfirmPassword As System.Windows.Forms.Label
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents CmdCancel As CloudToolkitN6.CloudDesktopButton
+    Friend WithEvents CmdSave As CloudToolkitN6.CloudDesktopButton
+End Class

@@ -1,0 +1,96 @@
+Imports System.Collections.Concurrent
+Imports System.IO
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test's forms on one UI thread, gives each test a fresh copy of the built-in
+''' database, and answers the message boxes a job shows.
+''' </summary>
+Public Module TestSupport
+
+    Private ReadOnly Work As New BlockingCollection(Of Action)
+    Private UiThread As Thread
+
+    Public Sub OnUi(ByVal action As Action)
+        If UiThread Is Nothing Then
+            UiThread = New Thread(Sub()
+                                      For Each item In Work.GetConsumingEnumerable()
+                                          item()
+                                      Next
+                                  End Sub)
+            UiThread.IsBackground = True
+            UiThread.SetApartmentState(ApartmentState.STA)
+            UiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        Work.Add(Sub()
+                     Try
+                         action()
+                         Application.DoEvents()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("UI action did not finish")
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Fresh settings and a fresh copy of the built-in database in a folder of its own, used
+    ''' through the stored database path as the program uses it.
+    ''' </summary>
+    Public Function FreshDatabase() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "printbill-tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllBytes(Path.Combine(folder, "PrintBill.mdb"), PrintBill.My.Resources.PrintBill)
+        PrintBill.My.MySettings.Default.Reset()
+        PrintBill.My.MySettings.Default.str_db_path = folder
+        ClassCon.sqlcon.Close()
+        ClassCon.Open_Connection()
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' Runs the action on the UI thread, answering every modal window it opens with the given
+    ''' answer, and returns the texts those windows showed.
+    ''' </summary>
+    Public Function Dialogs(ByVal answer As MsgBoxResult, ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        OnUi(Sub()
+                 Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
+                 AddHandler closer.Tick, Sub()
+                                             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                 If f.Modal Then
+                                                     Dim field = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                                     texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                                                     f.DialogResult = CType(answer, DialogResult)
+                                                 End If
+                                             Next
+                                         End Sub
+                 closer.Start()
+                 Try
+                     action()
+                 Finally
+                     closer.Stop()
+                     closer.Dispose()
+                 End Try
+             End Sub)
+        Return texts
+    End Function
+
+    ''' <summary>
+    ''' Reads one value from the test database.
+    ''' </summary>
+    Public Function Scalar(ByVal sql As String) As Object
+        Dim cmd = ClassCon.sqlcon.CreateCommand()
+        cmd.CommandText = sql
+        Return cmd.ExecuteScalar()
+    End Function
+
+End Module
