@@ -113,7 +113,7 @@ Partial Class Apropos
         Me.Name = "Apropos"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "À propos"
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)

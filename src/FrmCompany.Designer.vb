@@ -150,7 +150,6 @@ Partial Class FrmCompany
         '
         Me.TblSocieteBindingSource.DataMember = "TblSociete"
         Me.TblSocieteBindingSource.DataSource = Me.SlipChecksDataSet
-        Me.TblSocieteBindingSource.Sort = "cod_soc"
         '
         'SlipChecksDataSet
         '

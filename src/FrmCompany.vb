@@ -12,6 +12,10 @@ Public Class FrmCompany
         FrmPrintBill.TblSocieteTableAdapter.Fill(FrmPrintBill.PrintBillDataSet.TblSociete)
     End Sub
     Private Sub FrmAgency_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's BindingSource refuses a sort before its list is bound, and an empty logo without
+        ' a null image.
+        TblSocieteBindingSource.Sort = "cod_soc"
+        LOGOPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Load_Data()
         TxtSearch.Text = Nothing
         CmbSearchBy.Tag = Nothing : CmbSearchBy.Text = Nothing

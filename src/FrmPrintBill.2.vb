@@ -31,7 +31,9 @@ Partial Public Class FrmPrintBill
             strbw.Close()
         Catch ex As Exception
         End Try
-        ' Ends the whole application, not only this form.
+        ' Ends the whole application, not only this form. Mono's Application.Exit closes this form
+        ' again, so the handler is taken off first.
+        RemoveHandler Me.FormClosing, AddressOf FrmPrintBill_FormClosing
         Application.Exit()
     End Sub
 

@@ -38,6 +38,7 @@ Public Class FrmReportBillsDetaille
         ' The two Tags must form DataView sort syntax: a column name, then ASC or DESC.
         PrintBillDataSet.V_Bill.DefaultView.Sort = FrmFilterRptBillsDetaille.CmbSort.Tag & " " & FrmFilterRptBillsDetaille.CmbSortType.Tag
         ' Rebinding to the view makes the report see only the filtered, sorted rows.
+        V_BillBindingSource.Filter = PrintBillDataSet.V_Bill.DefaultView.RowFilter
         V_BillBindingSource.DataSource = PrintBillDataSet.V_Bill.DefaultView
 
         ReportViewer1.ShowParameterPrompts = True

@@ -34,6 +34,7 @@ Public Class FrmReportBillsEcheancier
         End If
         ' The Tags must form DataView sort syntax: a column, then ASC or DESC.
         PrintBillDataSet.V_Bill.DefaultView.Sort = FrmFilterRptBillsEcheancier.CmbSort.Tag & " " & FrmFilterRptBillsEcheancier.CmbSortType.Tag
+        V_BillBindingSource.Filter = PrintBillDataSet.V_Bill.DefaultView.RowFilter
         V_BillBindingSource.DataSource = PrintBillDataSet.V_Bill.DefaultView
 
         ReportViewer1.ShowParameterPrompts = True

@@ -495,7 +495,6 @@ Partial Class FrmSettingsBill
         '
         Me.TblParamBillBindingSource.DataMember = "TblParamBill"
         Me.TblParamBillBindingSource.DataSource = Me.PrintBillDataSet
-        Me.TblParamBillBindingSource.Sort = "Idparam asc"
         '
         'PrintBillDataSet
         '

@@ -4,6 +4,10 @@ Public Class FrmSettingsBill
         ' Validate and EndEdit push the focused box's pending edit into the row first; otherwise
         ' UpdateAll would miss the last change.
         Me.Validate()
+        ' Mono's EndEdit does not pull the boxes filled in code (default positions) into the row.
+        For Each b As Binding In Me.TblParamBillBindingSource.CurrencyManager.Bindings
+            b.WriteValue()
+        Next
         Me.TblParamBillBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.PrintBillDataSet)
         ' An empty offset becomes "0/0" so the split below always yields two parts.
@@ -19,6 +23,8 @@ Public Class FrmSettingsBill
     End Sub
 
     Private Sub FrmSettingsBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's BindingSource refuses a sort before its list is bound, and matches the column's case.
+        Me.TblParamBillBindingSource.Sort = "idparam asc"
         Me.TblParamBillTableAdapter.Fill(Me.PrintBillDataSet.TblParamBill)
         GlobalxyTextBox.Text = My.Settings.str_globalxy
     End Sub

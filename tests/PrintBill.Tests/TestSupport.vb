@@ -14,8 +14,14 @@ Public Module TestSupport
 
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
+    Private ReadOnly Answered As New HashSet(Of Form)
+    Private Depth As Integer
 
     Public Sub OnUi(ByVal action As Action)
+        If Thread.CurrentThread Is UiThread Then
+            action()
+            Return
+        End If
         If UiThread Is Nothing Then
             UiThread = New Thread(Sub()
                                       For Each item In Work.GetConsumingEnumerable()
@@ -57,18 +63,39 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
-    ''' Runs the action on the UI thread, answering every modal window it opens with the given
+    ''' Logs in as the administrator into "Société 1" through a new LoginForm, as a user does, and
+    ''' returns the main window it shows. Runs on the UI thread.
+    ''' </summary>
+    Public Function Login() As PrintBill.FrmPrintBill
+        Dim forms = PrintBill.My.MyProject.Forms
+        forms.FrmPrintBill = Nothing
+        forms.LoginForm = Nothing
+        Dim f = forms.LoginForm
+        f.Show()
+        f.CmbCompany.SelectedIndex = f.CmbCompany.FindStringExact("Société 1")
+        f.TxtUsername.Text = "admin"
+        f.TxtPassword.Text = "admin"
+        f.BtnOK.PerformClick()
+        Return forms.FrmPrintBill
+    End Function
+
+    ''' <summary>
+    ''' Runs the action on the UI thread, answering every modal window (its inspect sees it first) it opens with the given
     ''' answer, and returns the texts those windows showed.
     ''' </summary>
-    Public Function Dialogs(ByVal answer As MsgBoxResult, ByVal action As Action) As List(Of String)
+    Public Function Dialogs(ByVal answer As MsgBoxResult, ByVal action As Action, Optional ByVal inspect As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         OnUi(Sub()
+                 If Depth = 0 Then Answered.Clear()
+                 Depth += 1
                  Dim closer As New System.Windows.Forms.Timer With {.Interval = 50}
                  AddHandler closer.Tick, Sub()
+                                             Answered.RemoveWhere(Function(x) Not x.Visible)
                                              For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                                 If f.Modal Then
+                                                 If f.Modal AndAlso Answered.Add(f) Then
                                                      Dim field = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
                                                      texts.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                                                     If inspect IsNot Nothing Then inspect(f)
                                                      f.DialogResult = CType(answer, DialogResult)
                                                  End If
                                              Next
@@ -77,6 +104,7 @@ Public Module TestSupport
                  Try
                      action()
                  Finally
+                     Depth -= 1
                      closer.Stop()
                      closer.Dispose()
                  End Try
