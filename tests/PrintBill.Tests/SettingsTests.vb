@@ -1,0 +1,96 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' Saved parameters, the interface switch, the administration password and the update notice.
+''' </summary>
+Public Class SettingsTests
+
+    <Fact>
+    Public Sub Saved_parameters_written_on_close_are_restored_at_the_next_start_in_the_same_order()
+        Dim log As String = AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log"
+        Dim names() As String = {"str_db_path", "product_key", "bill_message", "edit_db_location", "mnt_ltr", "printer_default",
+                                 "order_activ", "order_bill", "default_agency", "agency_list", "default_tier", "id_param", "lib_param",
+                                 "str_init_sec", "single_multi_bill", "auto_update", "default_company", "skin", "option_bin_oct_dec_hex",
+                                 "str_type", "default_client", "str_startup_path", "str_msg", "str_link_check", "str_link_update"}
+        Dim settings = PrintBill.My.MySettings.Default
+        TestSupport.OnUi(Sub()
+                             TestSupport.FreshDatabase()
+                             For Each name In names
+                                 settings(name) = If(name = "product_key", "TR-" & name, name & "-value")
+                             Next
+                             settings.str_startup_path = "C:\PB\start"
+                             settings.splashscreen_timeout = 7
+                             settings.str_security = 2041
+                             settings.str_globalxy = "5/7"
+                             Dim f = PrintBill.My.MyProject.Forms.FrmPrint
+                             f.Show()
+                             f.Close()
+                             settings.Reset()
+                             Dim app As New PrintBill.My.MyApplication()
+                             GetType(PrintBill.My.MyApplication).GetMethod("OnInitialize", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, New Object() {New System.Collections.ObjectModel.ReadOnlyCollection(Of String)(New List(Of String))})
+                         End Sub)
+        File.Delete(log)
+        For Each name In names.Where(Function(n) n <> "str_startup_path")
+            Assert.Equal(If(name = "product_key", "TR-" & name, name & "-value"), CStr(settings(name)))
+        Next
+        Assert.Equal("C:\PB\start", settings.str_startup_path)
+        Assert.Equal(7, settings.splashscreen_timeout)
+        Assert.Equal(2041, settings.str_security)
+        Assert.Equal("5/7", settings.str_globalxy.TrimEnd())
+        settings.Reset()
+    End Sub
+
+    <Fact>
+    Public Sub F12_switches_the_interface_and_reshapes_the_main_window()
+        Dim states As New List(Of String)
+        TestSupport.OnUi(Sub()
+                             Dim main = TestSupport.Login()
+                             Dim press = GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
+                             For i As Integer = 1 To 2
+                                 press.Invoke(main, New Object() {New KeyEventArgs(Keys.F12)})
+                                 states.Add(String.Join("|", PrintBill.My.MySettings.Default.str_type, main.LblInterface.Text, main.LblBenifClt.Text,
+                                                        main.CmbClient.Visible, main.CmbTier.Visible, main.CmbAgency.Enabled, main.CmdClients.Enabled, main.CmdTiers.Enabled))
+                             Next
+                         End Sub)
+        ' FrmPrint's interface list starts with no selection, so the first F12 selects "Émetteur".
+        Assert.Equal({"Émetteur|Émetteur|&Bénéficiaire :|False|True|True|False|True",
+                      "Récepteur|Récepteur|&Client :|True|False|False|True|False"}, states.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub A_wrong_administration_password_is_refused()
+        Dim texts = TestSupport.Dialogs(MsgBoxResult.Ok,
+            Sub()
+                TestSupport.FreshDatabase()
+                Dim f = PrintBill.My.MyProject.Forms.FrmConnection
+                f.Show()
+                f.TxtPassword.Text = "admin"
+                f.BtnValider.PerformClick()
+                f.Hide()
+            End Sub)
+        Assert.Equal({"Vérifier le mot de passe"}, texts.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub Update_notice_naming_this_version_or_another_gets_its_answer()
+        Dim answers As New List(Of String)
+        TestSupport.OnUi(Sub()
+                             TestSupport.FreshDatabase()
+                             PrintBill.My.MySettings.Default.str_startup_path = Path.GetTempPath().TrimEnd("/"c)
+                             Dim notice As String = PrintBill.My.MySettings.Default.str_startup_path & "\Check_Updates_PrintBill.LOG"
+                             Dim completed = GetType(PrintBill.FrmCheckUpdates).GetMethod("BackgroundWorker1_RunWorkerCompleted", BindingFlags.Instance Or BindingFlags.NonPublic)
+                             For Each version In {"1.0", "2.5"}
+                                 File.WriteAllText(notice, "PrintBill Version {" & version & "}" & vbNewLine & "Nouveautés")
+                                 Dim f As New PrintBill.FrmCheckUpdates()
+                                 completed.Invoke(f, New Object() {Nothing, Nothing})
+                                 answers.Add(f.TextUpdates.Text.Trim() & "|" & f.Timer2.Enabled & "|" & File.Exists(notice))
+                                 f.Timer2.Stop()
+                                 f.Dispose()
+                             Next
+                         End Sub)
+        Assert.Equal({"C'est la version la plus récente.|False|False",
+                      "PrintBill Version {2.5}" & vbNewLine & "Nouveautés|True|False"}, answers.ToArray())
+    End Sub
+
+End Class
