@@ -83,6 +83,7 @@ Partial Class FrmAgency
         Me.TblAgencyBindingNavigator.AddNewItem = Nothing
         Me.TblAgencyBindingNavigator.BindingSource = Me.TblAgencyBindingSource
         Me.TblAgencyBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblAgencyBindingNavigator.CountItemFormat = "de {0}"
         Me.TblAgencyBindingNavigator.DeleteItem = Nothing
         Me.TblAgencyBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblAgencyBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultAgency, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

@@ -99,6 +99,7 @@ Partial Class FrmBill
         Me.V_BillBindingNavigator.AddNewItem = Nothing
         Me.V_BillBindingNavigator.BindingSource = Me.V_BillBindingSource
         Me.V_BillBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.V_BillBindingNavigator.CountItemFormat = "de {0}"
         Me.V_BillBindingNavigator.DeleteItem = Nothing
         Me.V_BillBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.V_BillBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.CmdFilter, Me.ToolStripSeparator3, Me.CmdReport, Me.ToolStripSeparator2, Me.CmdExit})

@@ -94,6 +94,7 @@ Partial Class FrmBillClient
         Me.V_Bill_ClientBindingNavigator.AddNewItem = Nothing
         Me.V_Bill_ClientBindingNavigator.BindingSource = Me.V_Bill_ClientBindingSource
         Me.V_Bill_ClientBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.V_Bill_ClientBindingNavigator.CountItemFormat = "de {0}"
         Me.V_Bill_ClientBindingNavigator.DeleteItem = Nothing
         Me.V_Bill_ClientBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.V_Bill_ClientBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdRefresh, Me.CmdFilter, Me.ToolStripSeparator2, Me.CmdExit})

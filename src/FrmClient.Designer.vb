@@ -109,6 +109,7 @@ Partial Class FrmClient
         Me.TblClientBindingNavigator.AddNewItem = Nothing
         Me.TblClientBindingNavigator.BindingSource = Me.TblClientBindingSource
         Me.TblClientBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblClientBindingNavigator.CountItemFormat = "de {0}"
         Me.TblClientBindingNavigator.DeleteItem = Nothing
         Me.TblClientBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblClientBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultAgency, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

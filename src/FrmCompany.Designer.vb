@@ -131,6 +131,7 @@ Partial Class FrmCompany
         Me.TblSocieteBindingNavigator.AddNewItem = Nothing
         Me.TblSocieteBindingNavigator.BindingSource = Me.TblSocieteBindingSource
         Me.TblSocieteBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblSocieteBindingNavigator.CountItemFormat = "de {0}"
         Me.TblSocieteBindingNavigator.DeleteItem = Nothing
         Me.TblSocieteBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblSocieteBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdLogo, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdDefaultCompany, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

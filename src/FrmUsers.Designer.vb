@@ -243,6 +243,7 @@ Partial Class FrmUsers
         Me.TblUserBindingNavigator.AddNewItem = Nothing
         Me.TblUserBindingNavigator.BindingSource = Me.TblUserBindingSource
         Me.TblUserBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblUserBindingNavigator.CountItemFormat = "de {0}"
         Me.TblUserBindingNavigator.DeleteItem = Nothing
         Me.TblUserBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblUserBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdChangePass, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdInfos, Me.CmdRefresh, Me.ToolStripSeparator2, Me.CmdExit})

@@ -241,6 +241,7 @@ Partial Class Frmtiers
         Me.TblTierBindingNavigator.AddNewItem = Nothing
         Me.TblTierBindingNavigator.BindingSource = Me.TblTierBindingSource
         Me.TblTierBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.TblTierBindingNavigator.CountItemFormat = "de {0}"
         Me.TblTierBindingNavigator.DeleteItem = Nothing
         Me.TblTierBindingNavigator.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.TblTierBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CmdAdd, Me.CmdEdit, Me.CmdDelete, Me.ToolStripSeparator1, Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.CmdInfos, Me.CmdDefaultTier, Me.CmdRefresh, Me.CmdPrint, Me.ToolStripSeparator2, Me.CmdExit})
