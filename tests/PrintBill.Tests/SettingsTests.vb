@@ -42,6 +42,16 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub Settings_left_at_their_defaults_survive_a_save_and_a_restart()
+        Dim settings = PrintBill.My.MySettings.Default
+        settings.Reset()
+        settings.single_multi_bill = Nothing
+        settings.Save()
+        settings.Reload()
+        Assert.Equal({"Émetteur", "Société 1", "0/0"}, {settings.str_type, settings.default_company, settings.str_globalxy})
+    End Sub
+
+    <Fact>
     Public Sub F12_switches_the_interface_and_reshapes_the_main_window()
         Dim states As New List(Of String)
         TestSupport.OnUi(Sub()
