@@ -26,11 +26,9 @@ Partial Class FrmSaveBill
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.TxtComment = New System.Windows.Forms.TextBox()
         Me.LblComment = New System.Windows.Forms.Label()
-        Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
         Me.CmdCancel = New CloudToolkitN6.CloudDesktopButton()
         Me.CmdSave = New CloudToolkitN6.CloudDesktopButton()
         Me.GroupBox2.SuspendLayout()
-        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'GroupBox2
@@ -68,10 +66,6 @@ Partial Class FrmSaveBill
         Me.LblComment.Size = New System.Drawing.Size(78, 14)
         Me.LblComment.TabIndex = 23
         Me.LblComment.Text = "&Commentaire"
-        '
-        'ErrorProvider1
-        '
-        Me.ErrorProvider1.ContainerControl = Me
         '
         'CmdCancel
         '
@@ -138,14 +132,12 @@ Partial Class FrmSaveBill
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
-        CType(Me.ErrorProvider1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents TxtComment As System.Windows.Forms.TextBox
     Friend WithEvents LblComment As System.Windows.Forms.Label
-    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents CmdCancel As CloudToolkitN6.CloudDesktopButton
     Friend WithEvents CmdSave As CloudToolkitN6.CloudDesktopButton
 End Class
