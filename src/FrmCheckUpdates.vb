@@ -18,7 +18,7 @@ Public Class FrmCheckUpdates
         Try
             Dim client As New WebClient()
             ' RunWorkerCompleted reads this file and then deletes it.
-            client.DownloadFile(My.Settings.str_link_check, My.Settings.str_startup_path & "\Check_Updates_PrintBill.LOG")
+            client.DownloadFile(My.Settings.str_link_check, IO.Path.Combine(Local_Folder(My.Settings.str_startup_path), "Check_Updates_PrintBill.LOG"))
         Catch ex As Exception
             ' This exits the Try, not the Sub, so the form reaches the completed handler without a
             ' notice file and reports no connection.
@@ -37,16 +37,16 @@ Public Class FrmCheckUpdates
     End Function
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Try
-            If IO.File.Exists(My.Settings.str_startup_path & "\Check_Updates_PrintBill.LOG") = True Then
+            If IO.File.Exists(IO.Path.Combine(Local_Folder(My.Settings.str_startup_path), "Check_Updates_PrintBill.LOG")) = True Then
                 ' Cleared so the waiting message is not kept in front of the notice text.
                 TextUpdates.Text = Nothing
-                Dim objReader As New IO.StreamReader(My.Settings.str_startup_path & "\Check_Updates_PrintBill.LOG", System.Text.Encoding.Default)
+                Dim objReader As New IO.StreamReader(IO.Path.Combine(Local_Folder(My.Settings.str_startup_path), "Check_Updates_PrintBill.LOG"), System.Text.Encoding.Default)
                 Do While objReader.EndOfStream = False
                     TextUpdates.Text = TextUpdates.Text & objReader.ReadLine & vbNewLine
                 Loop
                 objReader.Close()
                 ' Deleted after reading so the next check cannot read an old notice.
-                IO.File.Delete(My.Settings.str_startup_path & "\Check_Updates_PrintBill.LOG")
+                IO.File.Delete(IO.Path.Combine(Local_Folder(My.Settings.str_startup_path), "Check_Updates_PrintBill.LOG"))
             End If
             ' A missing notice file leaves the waiting message, which has no "Version", so a
             ' failed download is reported as no connection.
@@ -67,7 +67,7 @@ Public Class FrmCheckUpdates
             End If
         Catch ex As Exception
             ' Also removes the notice when reading or comparing fails.
-            IO.File.Delete(My.Settings.str_startup_path & "\Check_Updates_PrintBill.LOG")
+            IO.File.Delete(IO.Path.Combine(Local_Folder(My.Settings.str_startup_path), "Check_Updates_PrintBill.LOG"))
             MsgBox(ex.Message, MsgBoxStyle.Information, My.Application.Info.Title)
         End Try
     End Sub

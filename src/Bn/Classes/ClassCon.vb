@@ -42,6 +42,16 @@ Namespace Bn.Classes
         End Sub
 
         ''' <summary>
+        ''' A folder of the settings, written with "\" as on Windows, as this system's path; created
+        ''' when missing.
+        ''' </summary>
+        Public Function Local_Folder(ByVal folder As String) As String
+            folder = folder.Replace("\"c, IO.Path.DirectorySeparatorChar)
+            IO.Directory.CreateDirectory(folder)
+            Return folder
+        End Function
+
+        ''' <summary>
         ''' The 28 fields in the order My/MyApplication.vb reads them back, separated by "|".
         ''' </summary>
         Public Sub Sauve_Param_Global()

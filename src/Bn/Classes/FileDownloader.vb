@@ -186,7 +186,7 @@ Namespace Bn.Classes
                     _CurrentFileSize = 0
                     _DownloadSpeed = 0
                     Raise(Sub() RaiseEvent FileDownloadAttempting(Me, EventArgs.Empty))
-                    Dim target As String = Path.Combine(LocalDirectory, file.Name)
+                    Dim target As String = Path.Combine(Local_Folder(LocalDirectory), file.Name)
                     Using response As WebResponse = WebRequest.Create(file.Path).GetResponse()
                         _CurrentFileSize = response.ContentLength
                         Raise(Sub() RaiseEvent FileDownloadStarted(Me, EventArgs.Empty))
@@ -230,7 +230,8 @@ Namespace Bn.Classes
                 End If
             End If
             ' The last events are posted, not sent: the worker ends here, and an error in a handler
-            ' (FrmDownloader's Completed runs winrar.exe) then shows up on the UI thread instead of ending the program.
+            ' (FrmDownloader's Completed runs winrar.exe) then stays on the UI thread instead of ending
+            ' the program (Mono's UI thread drops it without a message).
             _IsBusy = False
             Dim canceledRun As Boolean = _cancel
             _context.Post(Sub(state)
