@@ -13,12 +13,10 @@ Public Class FrmActivation
     End Sub
 
     ''' <summary>
-    ''' The key goes through FrmAdmin's rule; the form closes only when that rule stored it.
+    ''' The key goes through FrmAdmin's rule; the form closes only when that rule accepted it.
     ''' </summary>
     Private Sub BtnValider_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnValider.Click
-        Dim str_key As String = TxtKey.Text
-        FrmAdmin.Apply_Product_Key(str_key)
-        If My.Settings.product_key = str_key Then
+        If FrmAdmin.Apply_Product_Key(TxtKey.Text) Then
             Me.Close()
         Else
             TxtKey.Focus()

@@ -63,8 +63,9 @@ Public Class FrmAdmin
     End Sub
     ''' <summary>
     ''' Applies a product key with the rule of the "Clé de produit" link; FrmActivation calls it too.
+    ''' True when the key was accepted.
     ''' </summary>
-    Public Sub Apply_Product_Key(ByVal str_product_key As String)
+    Public Function Apply_Product_Key(ByVal str_product_key As String) As Boolean
         Try
 
             Dim g As String = Nothing
@@ -105,10 +106,10 @@ Public Class FrmAdmin
                     End If
                 Else
                     MsgBox("vérifier la clé de produit !!!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Activation")
-                    Exit Sub
+                    Return False
                 End If
             Else
-                Exit Sub
+                Return False
             End If
 
 
@@ -124,9 +125,10 @@ Public Class FrmAdmin
                 Me.LblVersion.Text = "Version finale"
                 Me.LblVersion.ForeColor = Color.Green
             End If
+            Return True
         Catch ex As Exception
         End Try
-    End Sub
+    End Function
     Private Sub LinkDatabase_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkDatabase.LinkClicked
         Try
 
@@ -136,11 +138,14 @@ Public Class FrmAdmin
                 ' End stops the process at once, so the flag must be saved before it.
                 My.Settings.edit_db_location = "edit_db_location"
                 My.Settings.Save()
+                ' The next start reads SauveParam.log back, so the log must carry the flag too.
+                ClassCon.Sauve_Param_Global()
+                IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log", ClassCon.strSauveParam & Environment.NewLine)
 
                 MsgBox("Pour changer l'emplacement de la base données il faut redémarrer l'application", MsgBoxStyle.Information, "Base de données")
                 ' The new instance is launched before End. This assumes the executable is named
                 ' after the assembly.
-                Process.Start(Application.StartupPath & "\" & My.Application.Info.AssemblyName & ".exe")
+                Process.Start(IO.Path.Combine(Application.StartupPath, My.Application.Info.AssemblyName & ".exe"))
                 End
             Else
                 Exit Sub

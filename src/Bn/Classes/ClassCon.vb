@@ -62,7 +62,7 @@ Namespace Bn.Classes
                     .default_agency, .agency_list, .default_tier, .id_param, .lib_param,
                     CStr(.str_security), .str_init_sec, .single_multi_bill, .auto_update,
                     .default_company, .skin, .option_bin_oct_dec_hex, .str_type, .default_client,
-                    .str_startup_path, .str_msg, .str_link_check, .str_link_update, .str_globalxy})
+                    .str_startup_path, .str_msg, .str_link_check, .str_link_update, .str_globalxy.TrimEnd(ControlChars.Cr, ControlChars.Lf)})
             End With
         End Sub
 
