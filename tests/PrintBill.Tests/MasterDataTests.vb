@@ -278,6 +278,21 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
+    Public Sub Edit_and_delete_are_off_while_the_list_is_empty()
+        Dim states As New List(Of Boolean)
+        TestSupport.OnUi(Sub()
+                             TestSupport.FreshDatabase()
+                             Dim forms = PrintBill.My.MyProject.Forms
+                             forms.FrmAgency = Nothing
+                             Dim f = forms.FrmAgency
+                             f.Show()
+                             states.AddRange({f.CmdEdit.Enabled, f.CmdDelete.Enabled, f.CmdDefaultAgency.Enabled})
+                             f.Hide()
+                         End Sub)
+        Assert.Equal({False, False, False}, states.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Tier_search_filters_the_list_by_field_and_match_mode()
         TestSupport.FreshDatabase()
         For Each name In {"Ben Salah", "Salah Ben Ali", "Ali Salah", "Salah", "Karray"}
