@@ -87,8 +87,11 @@ Public Class SettingsTests
         Dim answers As New List(Of String)
         TestSupport.OnUi(Sub()
                              TestSupport.FreshDatabase()
-                             PrintBill.My.MySettings.Default.str_startup_path = Path.GetTempPath().TrimEnd("/"c)
-                             Dim notice As String = PrintBill.My.MySettings.Default.str_startup_path & "\Check_Updates_PrintBill.LOG"
+                             ' The startup folder as the settings keep it, the Windows way (a folder of the current
+                             ' directory here).
+                             PrintBill.My.MySettings.Default.str_startup_path = "C:\PBTEST"
+                             Dim notice As String = Path.GetFullPath(Path.Combine("C:", "PBTEST", "Check_Updates_PrintBill.LOG"))
+                             Directory.CreateDirectory(Path.GetDirectoryName(notice))
                              Dim completed = GetType(PrintBill.FrmCheckUpdates).GetMethod("BackgroundWorker1_RunWorkerCompleted", BindingFlags.Instance Or BindingFlags.NonPublic)
                              For Each version In {"1.0", "2.5"}
                                  File.WriteAllText(notice, "PrintBill Version {" & version & "}" & vbNewLine & "Nouveautés")
@@ -99,6 +102,7 @@ Public Class SettingsTests
                                  f.Dispose()
                              Next
                          End Sub)
+        Directory.Delete(Path.GetFullPath("C:"), True)
         Assert.Equal({"C'est la version la plus récente.|False|False",
                       "PrintBill Version {2.5}" & vbNewLine & "Nouveautés|True|False"}, answers.ToArray())
     End Sub
