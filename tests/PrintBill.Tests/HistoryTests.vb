@@ -57,10 +57,6 @@ Public Class HistoryTests
     End Function
 
     ''' <summary>Clicks a control the way a mouse click ends, through its OnClick.</summary>
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Clicks OK in the "Filtrage" dialog with one date, or with two.</summary>
     Private Shared Sub FilterDates(ByVal first As Date, Optional ByVal last As Date? = Nothing)
         Dim forms = PrintBill.My.MyProject.Forms
@@ -74,7 +70,7 @@ Public Class HistoryTests
             f.DateRadioButton.Checked = True
         End If
         f.DTP1.Value = first
-        ClickOn(f.CmdOK)
+        TestSupport.ClickOn(f.CmdOK)
         f.Close()
     End Sub
 

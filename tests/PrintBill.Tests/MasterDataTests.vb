@@ -1,22 +1,9 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Keeping companies (FrmCompany/FrmSaveCompany), beneficiaries (Frmtiers/FrmSaveTiers),
 ''' clients (FrmClient/FrmSaveClient) and a user's role, driven as a user does: the list window
 ''' open, the entry dialog filled, its button clicked, every message box answered.
 ''' </summary>
 Public Class MasterDataTests
-
-    ''' <summary>
-    ''' Clicks a control the way a mouse click ends, through its OnClick.
-    ''' </summary>
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return CInt(TestSupport.Scalar(sql))
-    End Function
 
     ''' <summary>
     ''' Selects, as a click on it does, the grid row whose first cell holds the value.
@@ -63,14 +50,14 @@ Public Class MasterDataTests
                     f.TxtAval.Text = "M. Karray"
                     f.TxtCinAval.Text = "01234567"
                     f.TxtAdresseAval.Text = "Route de Tunis"
-                    ClickOn(f.CmdSave)
+                    TestSupport.ClickOn(f.CmdSave)
                     rows = forms.FrmCompany.TblSocieteDataGridView.Rows.Count
                 Finally
                     forms.FrmCompany.Close()
                 End Try
             End Sub)
         Assert.Equal(New String() {"Etes-vous sûr que vous voulez enregistrer la société ?", "Société ajoutée avec succès"}, texts.ToArray())
-        Assert.Equal(1, Count("select count(*) from TblSociete where cod_soc='02' and Lib_Soc='Société l''Olivier' and Adr_Soc='Rue de Marseille' and ville_soc='Sfax' and Tin='1234567A' and Tel_Soc='74000000' and Fax_Soc='74000001' and Mail_Soc='contact@olivier.tn' and Resp_Soc='Mme Trabelsi' and aval='M. Karray' and cinaval='01234567' and adraval='Route de Tunis'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblSociete where cod_soc='02' and Lib_Soc='Société l''Olivier' and Adr_Soc='Rue de Marseille' and ville_soc='Sfax' and Tin='1234567A' and Tel_Soc='74000000' and Fax_Soc='74000001' and Mail_Soc='contact@olivier.tn' and Resp_Soc='Mme Trabelsi' and aval='M. Karray' and cinaval='01234567' and adraval='Route de Tunis'"))
         ' The list shows the new company at once.
         Assert.Equal(2, rows)
     End Sub
@@ -87,17 +74,17 @@ Public Class MasterDataTests
                 f.CmdSave.Tag = "ADD"
                 f.Cod_socTextBox.Text = "  "
                 f.Lib_SocTextBox.Text = "Société 2"
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 codeError = f.ErrorProvider1.GetError(f.Cod_socTextBox)
                 f.Cod_socTextBox.Text = "02"
                 f.Lib_SocTextBox.Text = " "
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 libelleError = f.ErrorProvider1.GetError(f.Lib_SocTextBox)
             End Sub)
         Assert.Empty(texts)
         Assert.Equal("Ajouter le code société", codeError)
         Assert.Equal("Ajouter le libellé", libelleError)
-        Assert.Equal(1, Count("select count(*) from TblSociete"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblSociete"))
     End Sub
 
     <Fact>
@@ -121,14 +108,14 @@ Public Class MasterDataTests
                     f.Adr_SocTextBox.Text = "Rue 1"
                     f.TxtAval.Text = "M. Karray"
                     f.CmdSave.Tag = "EDIT"
-                    ClickOn(f.CmdSave)
+                    TestSupport.ClickOn(f.CmdSave)
                     defaultCaption = forms.FrmCompany.CmdDefaultCompany.Text
                 Finally
                     forms.FrmCompany.Close()
                 End Try
             End Sub)
         Assert.Equal(New String() {"Etes-vous sûr que vous voulez enregistrer la société ?", "Société modifiée avec succès"}, texts.ToArray())
-        Assert.Equal(1, Count("select count(*) from TblSociete where cod_soc='01' and Lib_Soc='Société Une' and Adr_Soc='Rue 1' and aval='M. Karray'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblSociete where cod_soc='01' and Lib_Soc='Société Une' and Adr_Soc='Rue 1' and aval='M. Karray'"))
         Assert.Equal("Société 2", TestSupport.Scalar("select Lib_Soc from TblSociete where cod_soc='02'").ToString())
         Assert.Equal("Société Une", PrintBill.My.MySettings.Default.default_company)
         Assert.Equal("Société Une", defaultCaption)
@@ -148,7 +135,7 @@ Public Class MasterDataTests
                 SelectRow(forms.FrmCompany.TblSocieteDataGridView, "01")
                 forms.FrmCompany.CmdDelete.PerformClick()
             End Sub)
-        Dim afterRefusal = Count("select count(*) from TblSociete where cod_soc='01'")
+        Dim afterRefusal = TestSupport.Count("select count(*) from TblSociete where cod_soc='01'")
         deleted = TestSupport.Dialogs(MsgBoxResult.Yes,
             Sub()
                 Dim forms = PrintBill.My.MyProject.Forms
@@ -162,8 +149,8 @@ Public Class MasterDataTests
         Assert.Equal(New String() {"Vous n'avez pas le droit de supprimer la société actuelle"}, refused.ToArray())
         Assert.Equal(1, afterRefusal)
         Assert.Equal(New String() {"Etes-vous sûr que vous voulez supprimer la société ?", "Société supprimée avec succès"}, deleted.ToArray())
-        Assert.Equal(0, Count("select count(*) from TblSociete where cod_soc='02'"))
-        Assert.Equal(1, Count("select count(*) from TblSociete"))
+        Assert.Equal(0, TestSupport.Count("select count(*) from TblSociete where cod_soc='02'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblSociete"))
     End Sub
 
     <Fact>
@@ -212,7 +199,7 @@ Public Class MasterDataTests
                     f.CmdSave.Tag = "ADD"
                     f.TxtCodeTiers.Text = "Code automatique"
                     f.TxtLibelle.Text = "Ben Salah l'Aîné"
-                    ClickOn(f.CmdSave)
+                    TestSupport.ClickOn(f.CmdSave)
                     beforeClose = main.CmbTier.FindStringExact("Ben Salah l'Aîné")
                 Finally
                     forms.Frmtiers.Close()
@@ -239,12 +226,12 @@ Public Class MasterDataTests
                 f.CmdSave.Tag = "ADD"
                 f.TxtCodeTiers.Text = "Code automatique"
                 f.TxtLibelle.Text = "   "
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 errorText = f.ErrorProvider1.GetError(f.TxtLibelle)
             End Sub)
         Assert.Empty(texts)
         Assert.Equal("Ajouter le nom du bénéficiaire", errorText)
-        Assert.Equal(0, Count("select count(*) from TblTier"))
+        Assert.Equal(0, TestSupport.Count("select count(*) from TblTier"))
     End Sub
 
     <Fact>
@@ -270,8 +257,8 @@ Public Class MasterDataTests
                 End Try
             End Sub)
         Assert.Equal(New String() {"Etes-vous sûr que vous voulez supprimer le bénéficiaire ?", "Bénéficiaire supprimé avec succès"}, texts.ToArray())
-        Assert.Equal(0, Count("select count(*) from TblTier where nom_tier='Trabelsi'"))
-        Assert.Equal(1, Count("select count(*) from TblTier"))
+        Assert.Equal(0, TestSupport.Count("select count(*) from TblTier where nom_tier='Trabelsi'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblTier"))
         Assert.Equal(New String() {"Ben Salah"}, left)
         Assert.True(String.IsNullOrEmpty(PrintBill.My.MySettings.Default.default_tier))
         Assert.True(String.IsNullOrEmpty(caption))
@@ -361,7 +348,7 @@ Public Class MasterDataTests
                     f.TxtAval.Text = "M. Gharbi"
                     f.TxtCinAval.Text = "07654321"
                     f.TxtAdresseAval.Text = "Rue de Rome"
-                    ClickOn(f.CmdSave)
+                    TestSupport.ClickOn(f.CmdSave)
                     rows = forms.FrmClient.TblClientDataGridView.Rows.Count
                 Finally
                     forms.FrmClient.Close()
@@ -369,7 +356,7 @@ Public Class MasterDataTests
             End Sub)
         Dim code = TestSupport.Scalar("select max(cod_client) from TblClient").ToString()
         Assert.Equal(New String() {"Etes-vous sûr que vous voulez enregistrer le client ?", "Client ajouté avec succès" & vbNewLine & "Code Client : " & code}, texts.ToArray())
-        Assert.Equal(1, Count("select count(*) from TblClient where nom_client='Société d''Import' and adr_client='Zone industrielle' and ville='Sousse' and bank_client='BIAT' and adr_bank='Avenue Bourguiba' and cod_devise='TND' and rib='08123456789012345678' and aval='M. Gharbi' and cinaval='07654321' and adraval='Rue de Rome'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblClient where nom_client='Société d''Import' and adr_client='Zone industrielle' and ville='Sousse' and bank_client='BIAT' and adr_bank='Avenue Bourguiba' and cod_devise='TND' and rib='08123456789012345678' and aval='M. Gharbi' and cinaval='07654321' and adraval='Rue de Rome'"))
         Assert.Equal(1, rows)
     End Sub
 
@@ -385,12 +372,12 @@ Public Class MasterDataTests
                 f.TxtCodeClient.Text = "Code automatique"
                 f.TxtLibelle.Text = "Société d'Import"
                 f.TxtRIB.Text = "0812345678901234567"
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 f.TxtRIB.Text = Nothing
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
             End Sub)
         Assert.Equal(New String() {"Vérifier RIB", "Ajouter RIB"}, texts.ToArray())
-        Assert.Equal(0, Count("select count(*) from TblClient"))
+        Assert.Equal(0, TestSupport.Count("select count(*) from TblClient"))
     End Sub
 
     ' ----- Users -----
@@ -409,7 +396,7 @@ Public Class MasterDataTests
                 u.TxtUsername.Text = "sami"
                 u.TxtPassword.Text = "secret"
                 u.CmbRole.SelectedIndex = u.CmbRole.FindStringExact("Utilisateur")
-                ClickOn(u.CmdSave)
+                TestSupport.ClickOn(u.CmdSave)
             End Sub)
         Dim texts = TestSupport.Dialogs(MsgBoxResult.Ok,
             Sub()

@@ -1,18 +1,9 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The entry dialogs FrmSaveAgency, FrmSaveUsers, FrmSaveBill, FrmChangePass and FrmViewUsers,
 ''' driven as a user does: fields filled, then the dialog's button clicked, every message box
 ''' answered.
 ''' </summary>
 Public Class SaveDialogTests
-
-    ''' <summary>
-    ''' Clicks a control the way a mouse click ends, through its OnClick.
-    ''' </summary>
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
 
     ''' <summary>
     ''' The main form's labels as the login leaves them for the administrator and Société 1.
@@ -24,10 +15,6 @@ Public Class SaveDialogTests
         main.LblRole.Text = "Administrateur"
         main.LblCompany.Tag = TestSupport.Scalar("select cod_soc from TblSociete").ToString()
     End Sub
-
-    Private Shared Function Count(ByVal sql As String) As Integer
-        Return CInt(TestSupport.Scalar(sql))
-    End Function
 
     <Fact>
     Public Sub Agency_add_saves_the_row()
@@ -43,17 +30,17 @@ Public Class SaveDialogTests
                 f.TxtAdrAgency.Text = "Avenue de Carthage"
                 f.TxtDevise.Text = "TND"
                 f.TxtRIB.Text = "12345678901234567890"
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
             End Sub)
         Assert.Equal("Etes-vous sûr que vous voulez enregistrer l'agence ?", texts(0))
         Assert.StartsWith("Agence ajoutée avec succès", texts(1))
-        Assert.Equal(1, Count("select count(*) from TblAgency where lib_agc='Agence l''Ariana' and adr_agc='Avenue de Carthage' and cod_devise='TND' and rib='12345678901234567890'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblAgency where lib_agc='Agence l''Ariana' and adr_agc='Avenue de Carthage' and cod_devise='TND' and rib='12345678901234567890'"))
     End Sub
 
     <Fact>
     Public Sub Agency_without_libelle_is_refused()
         TestSupport.FreshDatabase()
-        Dim before = Count("select count(*) from TblAgency")
+        Dim before = TestSupport.Count("select count(*) from TblAgency")
         Dim errorText As String = Nothing
         Dim texts = TestSupport.Dialogs(MsgBoxResult.Yes,
             Sub()
@@ -63,12 +50,12 @@ Public Class SaveDialogTests
                 f.CmdSave.Tag = "ADD"
                 f.TxtLibelle.Text = "   "
                 f.TxtAdrAgency.Text = "Avenue de Carthage"
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 errorText = f.ErrorProvider1.GetError(f.TxtLibelle)
             End Sub)
         Assert.Empty(texts)
         Assert.Equal("Ajouter le libellé", errorText)
-        Assert.Equal(before, Count("select count(*) from TblAgency"))
+        Assert.Equal(before, TestSupport.Count("select count(*) from TblAgency"))
     End Sub
 
     <Fact>
@@ -84,11 +71,11 @@ Public Class SaveDialogTests
                 f.TxtUsername.Text = "sami"
                 f.TxtPassword.Text = "secret"
                 f.CmbRole.SelectedIndex = f.CmbRole.FindStringExact("Utilisateur")
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
             End Sub)
         Assert.Equal("Etes-vous sûr que vous voulez enregistrer l'utilisateur ?", texts(0))
         Assert.StartsWith("Utilisateur ajouté avec succès", texts(1))
-        Assert.Equal(1, Count("select count(*) from TblUser where User_Login='sami' and Pass='secret' and Ty_pe='Utilisateur'"))
+        Assert.Equal(1, TestSupport.Count("select count(*) from TblUser where User_Login='sami' and Pass='secret' and Ty_pe='Utilisateur'"))
     End Sub
 
     <Fact>
@@ -104,12 +91,12 @@ Public Class SaveDialogTests
                 f.TxtUsername.Text = "sami"
                 f.TxtPassword.Text = Nothing
                 f.CmbRole.SelectedIndex = f.CmbRole.FindStringExact("Utilisateur")
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 errorText = f.ErrorProvider1.GetError(f.TxtPassword)
             End Sub)
         Assert.Empty(texts)
         Assert.Equal("Ajouter le mot de passe", errorText)
-        Assert.Equal(0, Count("select count(*) from TblUser where User_Login='sami'"))
+        Assert.Equal(0, TestSupport.Count("select count(*) from TblUser where User_Login='sami'"))
     End Sub
 
     <Fact>
@@ -124,7 +111,7 @@ Public Class SaveDialogTests
                 f.TxtOldPassword.Text = "admin"
                 f.TxtNewPassword.Text = "nouveau"
                 f.TxtConfirmPassword.Text = "nouveau"
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
             End Sub)
         Assert.Equal(New String() {"Mot de passe modifié avec succès"}, texts.ToArray())
         Assert.Equal("nouveau", TestSupport.Scalar("select Pass from TblUser where User_Login='admin'").ToString())
@@ -143,7 +130,7 @@ Public Class SaveDialogTests
                 f.TxtOldPassword.Text = "faux"
                 f.TxtNewPassword.Text = "nouveau"
                 f.TxtConfirmPassword.Text = "nouveau"
-                ClickOn(f.CmdSave)
+                TestSupport.ClickOn(f.CmdSave)
                 errorText = f.ErrorProvider1.GetError(f.TxtOldPassword)
             End Sub)
         Assert.Empty(texts)
@@ -186,7 +173,7 @@ Public Class SaveDialogTests
                     Dim f = forms.FrmSaveBill
                     f.TxtComment.Text = "payée"
                     f.CmdSave.Tag = "EDIT"
-                    ClickOn(f.CmdSave)
+                    TestSupport.ClickOn(f.CmdSave)
                 Finally
                     forms.FrmBill.Close()
                 End Try

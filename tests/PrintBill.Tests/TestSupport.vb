@@ -113,6 +113,17 @@ Public Module TestSupport
     End Function
 
     ''' <summary>
+    ''' Clicks a control the way a mouse click ends, through its OnClick.
+    ''' </summary>
+    Public Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Function Count(ByVal sql As String) As Integer
+        Return CInt(Scalar(sql))
+    End Function
+
+    ''' <summary>
     ''' Reads one value from the test database.
     ''' </summary>
     Public Function Scalar(ByVal sql As String) As Object
