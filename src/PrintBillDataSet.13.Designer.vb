@@ -102,223 +102,106 @@ Partial Public Class PrintBillDataSet
     End Class
     
     '''<summary>
-    '''Row event argument class
+    '''Row event argument: the row and what happened to it.
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public MustInherit Class RowChangeEvent(Of TRow As Global.System.Data.DataRow)
+        Inherits Global.System.EventArgs
+
+        Public ReadOnly Property Row() As TRow
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+
+        Protected Sub New(ByVal row As TRow, ByVal action As Global.System.Data.DataRowAction)
+            Me.Row = row
+            Me.Action = action
+        End Sub
+    End Class
+
     Public Class TblAgencyRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblAgencyRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblAgencyRow)
+
         Public Sub New(ByVal row As TblAgencyRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblBillRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblBillRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblBillRow)
+
         Public Sub New(ByVal row As TblBillRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblBillClientRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblBillClientRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblBillClientRow)
+
         Public Sub New(ByVal row As TblBillClientRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblClientRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblClientRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblClientRow)
+
         Public Sub New(ByVal row As TblClientRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblLogoRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblLogoRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblLogoRow)
+
         Public Sub New(ByVal row As TblLogoRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblParamBillRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblParamBillRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblParamBillRow)
+
         Public Sub New(ByVal row As TblParamBillRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblSocieteRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblSocieteRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblSocieteRow)
+
         Public Sub New(ByVal row As TblSocieteRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblTierRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblTierRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblTierRow)
+
         Public Sub New(ByVal row As TblTierRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class TblUserRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As TblUserRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of TblUserRow)
+
         Public Sub New(ByVal row As TblUserRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class V_BillRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As V_BillRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of V_BillRow)
+
         Public Sub New(ByVal row As V_BillRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
-    '''<summary>
-    '''Row event argument class
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+
     Public Class V_Bill_ClientRowChangeEvent
-        Inherits Global.System.EventArgs
-        
-        Private eventRow As V_Bill_ClientRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Inherits RowChangeEvent(Of V_Bill_ClientRow)
+
         Public Sub New(ByVal row As V_Bill_ClientRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
+            MyBase.New(row, action)
         End Sub
     End Class
-    
 End Class
