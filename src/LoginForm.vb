@@ -12,6 +12,9 @@ Public Class LoginForm
             End If
             My.Settings.edit_db_location = Nothing
             My.Settings.Save()
+            ' The next start reads SauveParam.log back, so the log must carry the choice too.
+            ClassCon.Sauve_Param_Global()
+            IO.File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log", ClassCon.strSauveParam & Environment.NewLine)
             If sqlcon.State <> ConnectionState.Open Then
                 sqlcon.ConnectionString = ConnectionString()
             End If

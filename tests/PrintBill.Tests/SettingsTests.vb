@@ -6,6 +6,15 @@ Imports System.Reflection
 ''' </summary>
 Public Class SettingsTests
 
+    ''' <summary>
+    ''' A start with fresh settings: the program's own initialisation restores SauveParam.log.
+    ''' </summary>
+    Private Shared Sub Restart()
+        PrintBill.My.MySettings.Default.Reset()
+        Dim app As New PrintBill.My.MyApplication()
+        GetType(PrintBill.My.MyApplication).GetMethod("OnInitialize", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, New Object() {New System.Collections.ObjectModel.ReadOnlyCollection(Of String)(New List(Of String))})
+    End Sub
+
     <Fact>
     Public Sub Saved_parameters_written_on_close_are_restored_at_the_next_start_in_the_same_order()
         Dim log As String = AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log"
@@ -26,9 +35,7 @@ Public Class SettingsTests
                              Dim f = PrintBill.My.MyProject.Forms.FrmPrint
                              f.Show()
                              f.Close()
-                             settings.Reset()
-                             Dim app As New PrintBill.My.MyApplication()
-                             GetType(PrintBill.My.MyApplication).GetMethod("OnInitialize", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, New Object() {New System.Collections.ObjectModel.ReadOnlyCollection(Of String)(New List(Of String))})
+                             Restart()
                          End Sub)
         File.Delete(log)
         For Each name In names.Where(Function(n) n <> "str_startup_path")
@@ -45,10 +52,34 @@ Public Class SettingsTests
     Public Sub Settings_left_at_their_defaults_survive_a_save_and_a_restart()
         Dim settings = PrintBill.My.MySettings.Default
         settings.Reset()
-        settings.single_multi_bill = Nothing
+        settings.Reload()
         settings.Save()
         settings.Reload()
         Assert.Equal({"Émetteur", "Société 1", "0/0"}, {settings.str_type, settings.default_company, settings.str_globalxy})
+    End Sub
+
+    <Fact>
+    Public Sub Database_location_asked_at_the_login_is_not_asked_again_at_the_next_start()
+        Dim log As String = AppDomain.CurrentDomain.BaseDirectory & "SauveParam.log"
+        Dim settings = PrintBill.My.MySettings.Default
+        Dim folder As String = Nothing
+        Dim asked = TestSupport.Dialogs(MsgBoxResult.Cancel,
+            Sub()
+                folder = TestSupport.FreshDatabase()
+                ' As Administration leaves it before restarting the program.
+                settings.edit_db_location = "edit_db_location"
+                ClassCon.Sauve_Param_Global()
+                File.WriteAllText(log, ClassCon.strSauveParam)
+                Dim forms = PrintBill.My.MyProject.Forms
+                forms.LoginForm = Nothing
+                forms.LoginForm.Show()
+                forms.LoginForm = Nothing
+                Restart()
+            End Sub)
+        File.Delete(log)
+        Assert.Equal(1, asked.Count)
+        Assert.Equal({"", folder}, {settings.edit_db_location, settings.str_db_path})
+        settings.Reset()
     End Sub
 
     <Fact>
