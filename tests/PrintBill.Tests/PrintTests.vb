@@ -156,6 +156,24 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub Series_amount_calculator_computes_the_expression_and_answers_an_invalid_one()
+        Dim results As New List(Of String)
+        Dim messages As New List(Of String)
+        TestSupport.Dialogs(MsgBoxResult.Ok, Sub() PrintBill.My.MyProject.Forms.Calculatrice.ShowDialog(),
+            Sub(f)
+                Dim calc = TryCast(f, PrintBill.Calculatrice)
+                If calc Is Nothing Then Return
+                For Each expression In {"1250.75*3", "12+", "1000/3"}
+                    calc.TxtCalcul.Text = expression
+                    messages.AddRange(TestSupport.Dialogs(MsgBoxResult.Ok, Sub() calc.BtnCalculer.PerformClick()))
+                    results.Add(calc.LblResultat.Text)
+                Next
+            End Sub)
+        Assert.Equal({"3752,250", "", "333,333"}, results.ToArray())
+        Assert.Single(messages)
+    End Sub
+
+    <Fact>
     Public Sub Series_prints_one_page_per_row_and_records_each_row()
         Dim refused As List(Of String) = Nothing
         TestSupport.Dialogs(MsgBoxResult.Yes,
