@@ -81,12 +81,12 @@ Public Class FrmMultiBill
     End Sub
     Private Sub BtnEditDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnEditDate.Click
         Try
-            ' With no row selected, SelectedIndices(0) throws an error whose message starts with
-            ' "InvalidArgument". The handler below turns that into a prompt.
+            ' With no row selected, SelectedIndices(0) throws ArgumentOutOfRangeException. The
+            ' handler below turns that into a prompt.
             FrmEditDate.DTP.Value = CDate(LVMultiBill.Items(LVMultiBill.SelectedIndices(0)).SubItems(2).Text)
             FrmEditDate.ShowDialog()
         Catch ex As Exception
-            If ex.Message.StartsWith("InvalidArgument") Then
+            If TypeOf ex Is ArgumentOutOfRangeException Then
                 MsgBox("Selectionner la date à modifier", MsgBoxStyle.Critical, My.Application.Info.Title)
             Else
                 MsgBox(ex.Message, MsgBoxStyle.Critical, My.Application.Info.Title)

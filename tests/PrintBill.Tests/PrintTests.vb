@@ -114,7 +114,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Series_plan_splits_the_amount_by_periodicity_and_tracks_the_difference()
+    Public Sub Series_plan_splits_the_amount_tracks_the_difference_and_asks_for_a_row_to_redate()
         Dim rows As New List(Of String())
         Dim difference As String = Nothing
         Dim refused As List(Of String) = Nothing
@@ -145,13 +145,16 @@ Public Class PrintTests
                         edit.BtnOK.PerformClick()
                     End Sub)
                 difference = series.LblDiff.Text
-                refused = TestSupport.Dialogs(MsgBoxResult.Ok, Sub() series.BtnPrint.PerformClick())
+                refused = TestSupport.Dialogs(MsgBoxResult.Ok, Sub()
+                                                                   series.BtnEditDate.PerformClick()
+                                                                   series.BtnPrint.PerformClick()
+                                                               End Sub)
             End Sub)
         Assert.Equal({"333,333", "333,333", "333,334"}, rows.Select(Function(r) r(0)).ToArray())
         Assert.StartsWith("TROIS CENT TRENTE-TROIS DINARS 333 MILLIMES", rows(0)(1))
         Assert.Equal({"31/01/2027", "28/02/2027", "31/03/2027"}, rows.Select(Function(r) r(2)).ToArray())
         Assert.Equal("33,334", difference)
-        Assert.Equal({"Vérifier les montants"}, refused.ToArray())
+        Assert.Equal({"Selectionner la date à modifier", "Vérifier les montants"}, refused.ToArray())
         Assert.Equal(0, CInt(TestSupport.Scalar("select count(*) from TblBill")))
     End Sub
 
