@@ -161,9 +161,9 @@ Public Class FrmBillClient
                 Dim Rech__Text As String = Regex.Replace(TxtSearch.Text, "'", "''")
                 ' An empty CmbSearchBy means no column is in Tag yet, so no filter can be built.
                 If CmbSearchBy.Text <> Nothing Then
-                    ' These indices (idbill, mntbill, cod_client, bank_client, user_login) always
-                    ' use an exact match, whatever radio button is checked.
-                    If CmbSearchBy.SelectedIndex = 0 Or CmbSearchBy.SelectedIndex = 1 Or CmbSearchBy.SelectedIndex = 2 Or CmbSearchBy.SelectedIndex = 4 Or CmbSearchBy.SelectedIndex = 6 Then
+                    ' These indices (idbill, mntbill, cod_client, iduser) always use an exact match,
+                    ' whatever radio button is checked. This list must follow the item order of CmbSearchBy.
+                    If CmbSearchBy.SelectedIndex = 0 Or CmbSearchBy.SelectedIndex = 1 Or CmbSearchBy.SelectedIndex = 2 Or CmbSearchBy.SelectedIndex = 5 Then
                         V_Bill_ClientBindingSource.Filter = CmbSearchBy.Tag & " = '" & Rech__Text & "'" & " and cod_soc ='" & FrmPrintBill.LblCompany.Tag & "'"
                     Else
                         If StartWithRadioButton.Checked = True Then

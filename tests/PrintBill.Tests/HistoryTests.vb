@@ -128,8 +128,9 @@ Public Class HistoryTests
     End Sub
 
     <Fact>
-    Public Sub Client_history_lists_the_company_client_bills_and_filters_them()
+    Public Sub Client_history_lists_the_company_client_bills_filters_and_searches_them()
         Dim all As Decimal() = Nothing, names As Object() = Nothing, between As Decimal() = Nothing
+        Dim byUser As Decimal() = Nothing, byBank As Decimal() = Nothing
         Dim texts = TestSupport.Dialogs(MsgBoxResult.Ok,
             Sub()
                 TestSupport.FreshDatabase()
@@ -155,6 +156,13 @@ Public Class HistoryTests
                     names = Column(f.V_Bill_ClientDataGridView, "nom_client")
                     FilterDates(New Date(2026, 5, 10), New Date(2026, 6, 3))
                     between = Amounts(f.V_Bill_ClientDataGridView)
+                    f.CmdRefresh.PerformClick()
+                    f.CmbSearchBy.SelectedIndex = 5 ' Code Utilisateur
+                    f.TxtSearch.Text = "1"
+                    byUser = Amounts(f.V_Bill_ClientDataGridView)
+                    f.CmbSearchBy.SelectedIndex = 4 ' Agence, "contient"
+                    f.TxtSearch.Text = "ST"
+                    byBank = Amounts(f.V_Bill_ClientDataGridView)
                 Finally
                     f.Close()
                     main.Hide()
@@ -164,6 +172,8 @@ Public Class HistoryTests
         Assert.Equal({75.25D, 80D, 90D}, all)
         Assert.Equal(New Object() {"Gharbi", "Jaziri", "Gharbi"}, names)
         Assert.Equal({80D, 90D}, between)
+        Assert.Equal({75.25D, 80D, 90D}, byUser)
+        Assert.Equal({75.25D, 90D}, byBank)
     End Sub
 
     ''' <summary>The report window's grid and parameter lines, read while it is open.</summary>
