@@ -346,13 +346,14 @@ Public Class FrmClient
 
     Private Sub FrmClient_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The billing screen's client table is refilled so it sees adds, edits and deletes made
-        ' here.
+        ' here, and its selection is restored.
+        Dim LastClient As Integer = FrmPrintBill.CmbClient.SelectedIndex
         FrmPrintBill.TblClientTableAdapter.Fill(FrmPrintBill.PrintBillDataSet.TblClient)
         Try
-            ' Comparing with Nothing means a non-zero count; an out-of-range LastAgency is
+            ' Comparing with Nothing means a non-zero count; an out-of-range LastClient is
             ' swallowed by the empty Catch.
-            If FrmPrintBill.CmbAgency.Items.Count <> Nothing Then
-                FrmPrintBill.CmbAgency.SelectedIndex = ClassCon.LastAgency
+            If FrmPrintBill.CmbClient.Items.Count <> Nothing Then
+                FrmPrintBill.CmbClient.SelectedIndex = LastClient
             End If
         Catch ex As Exception
 

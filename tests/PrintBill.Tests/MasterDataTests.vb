@@ -380,6 +380,29 @@ Public Class MasterDataTests
         Assert.Equal(0, TestSupport.Count("select count(*) from TblClient"))
     End Sub
 
+    <Fact>
+    Public Sub Closing_the_clients_window_keeps_the_main_window_client()
+        Dim client As String = Nothing, agency As Integer
+        TestSupport.Dialogs(MsgBoxResult.Cancel,
+            Sub()
+                TestSupport.FreshDatabase()
+                PrintBill.My.MySettings.Default.str_type = "Récepteur"
+                TestSupport.Scalar("insert into TblClient(nom_client) values('Gharbi')")
+                TestSupport.Scalar("insert into TblClient(nom_client) values('Jaziri')")
+                TestSupport.Scalar("insert into TblAgency(lib_agc) values('BIAT')")
+                TestSupport.Scalar("insert into TblAgency(lib_agc) values('STB')")
+                Dim main = TestSupport.Login()
+                main.CmbClient.SelectedIndex = main.CmbClient.FindStringExact("Jaziri")
+                main.CmbAgency.SelectedIndex = 1
+                main.CmdClients.PerformClick()
+                client = main.CmbClient.Text
+                agency = main.CmbAgency.SelectedIndex
+                main.Hide()
+            End Sub)
+        Assert.Equal("Jaziri", client)
+        Assert.Equal(1, agency)
+    End Sub
+
     ' ----- Users -----
 
     <Fact>
