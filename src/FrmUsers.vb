@@ -77,7 +77,7 @@ Public Class FrmUsers
         End Try
     End Sub
 
-    Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged
+    Private Sub TxtSearch_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtSearch.TextChanged, TxtSearch.SelectedIndexChanged
         Try
             If TxtSearch.Text <> Nothing Then
                 Dim txtreplace As String = Regex.Replace(TxtSearch.Text, "'", "''")

@@ -406,6 +406,26 @@ Public Class MasterDataTests
     ' ----- Users -----
 
     <Fact>
+    Public Sub Users_search_by_role_filters_the_list()
+        TestSupport.FreshDatabase()
+        TestSupport.Scalar("insert into TblUser(user_login,pass,ty_pe) values('sami','secret','Utilisateur')")
+        Dim found As New List(Of String)
+        TestSupport.OnUi(Sub()
+                             Dim forms = PrintBill.My.MyProject.Forms
+                             forms.FrmUsers = Nothing
+                             Dim f = forms.FrmUsers
+                             f.Show()
+                             f.CmbSearchBy.SelectedIndex = 3 ' Rôle
+                             For Each role In {"Utilisateur", "Administrateur"}
+                                 f.TxtSearch.SelectedIndex = f.TxtSearch.FindStringExact(role)
+                                 found.Add(String.Join(",", f.TblUserBindingSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("user_login")))))
+                             Next
+                             f.Close()
+                         End Sub)
+        Assert.Equal({"sami", "admin"}, found.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Added_user_logs_in_and_is_refused_the_settings()
         TestSupport.FreshDatabase()
         Dim role As String = Nothing, shown As Boolean
