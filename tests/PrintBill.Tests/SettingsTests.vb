@@ -114,6 +114,35 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub Administration_draws_the_activation_state()
+        Dim state As String = Nothing
+        Dim redPixels As Integer = 0
+        TestSupport.Dialogs(MsgBoxResult.Cancel,
+            Sub()
+                TestSupport.FreshDatabase()
+                Dim f = PrintBill.My.MyProject.Forms.FrmConnection
+                f.Show()
+                f.TxtPassword.Text = "osp2014"
+                f.BtnValider.PerformClick()
+            End Sub,
+            Sub(admin)
+                Dim label = CType(admin, PrintBill.FrmAdmin).LblVersion
+                state = label.Text
+                Using picture As New Bitmap(label.Width, label.Height), g = Graphics.FromImage(picture)
+                    GetType(Control).GetMethod("OnPaint", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(label, New Object() {New PaintEventArgs(g, label.ClientRectangle)})
+                    For x As Integer = 0 To picture.Width - 1
+                        For y As Integer = 0 To picture.Height - 1
+                            Dim c = picture.GetPixel(x, y)
+                            If c.A > 0 AndAlso c.R > 150 AndAlso c.G < 100 AndAlso c.B < 100 Then redPixels += 1
+                        Next
+                    Next
+                End Using
+            End Sub)
+        Assert.Equal("Application non activée", state)
+        Assert.True(redPixels > 20, "the state label drew " & redPixels & " red pixels")
+    End Sub
+
+    <Fact>
     Public Sub Update_notice_naming_this_version_or_another_gets_its_answer()
         Dim answers As New List(Of String)
         TestSupport.OnUi(Sub()
