@@ -9,7 +9,8 @@ Imports System.Threading
 Public Class DownloaderTests
 
     ''' <summary>
-    ''' Serves the same 2 MB of bytes at every address, in 64 KB pieces; addresses containing "slow" wait 30 ms per piece.
+    ''' Serves the same 2 MB of bytes at every address, in 64 KB pieces; addresses containing "slow" wait 30 ms per piece,
+    ''' addresses containing "cut" close the connection after half of them.
     ''' </summary>
     Private Class LocalServer
         Implements IDisposable
@@ -51,6 +52,10 @@ Public Class DownloaderTests
                 If context.Request.HttpMethod <> "HEAD" Then
                     Dim slow As Boolean = context.Request.Url.AbsolutePath.Contains("slow")
                     For i As Integer = 0 To Data.Length - 1 Step 65536
+                        If i = Data.Length \ 2 AndAlso context.Request.Url.AbsolutePath.Contains("cut") Then
+                            context.Response.Abort()
+                            Return
+                        End If
                         context.Response.OutputStream.Write(Data, i, 65536)
                         If slow Then Thread.Sleep(30)
                     Next
@@ -138,6 +143,35 @@ Public Class DownloaderTests
                 Assert.Equal(New String() {"CancelRequested", "DeletingFilesAfterCancel", "Canceled"}, events.ToArray())
                 Assert.Empty(Directory.GetFiles(folder))
                 Assert.False(downloader.IsBusy)
+            Finally
+                Directory.Delete(folder, True)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AFileCutOffByTheServerRaisesCanceledAndIsDeleted()
+        Dim folder As String = NewFolder()
+        Using server As New LocalServer
+            Try
+                Dim downloader As New FileDownloader(False)
+                Dim finished As New ManualResetEvent(False)
+                Dim ending As String = Nothing
+                AddHandler downloader.Completed, Sub(s, e)
+                                                     ending = "Completed"
+                                                     finished.Set()
+                                                 End Sub
+                AddHandler downloader.Canceled, Sub(s, e)
+                                                    ending = "Canceled"
+                                                    finished.Set()
+                                                End Sub
+                downloader.LocalDirectory = folder
+                downloader.Files.Add(New FileDownloader.FileInfo(server.BaseUrl & "cut.bin"))
+                downloader.Start()
+
+                Assert.True(finished.WaitOne(30000), "the download did not end within 30 s")
+                Assert.Equal("Canceled", ending)
+                Assert.Empty(Directory.GetFiles(folder))
             Finally
                 Directory.Delete(folder, True)
             End Try

@@ -10,7 +10,7 @@ Namespace Bn.Classes
     ''' SynchronizationContext (the UI thread for FrmDownloader), so the handlers may touch controls.
     ''' The constructor's Boolean is the starting value of SupportsProgress: FrmDownloader passes False, then its
     ''' "Calculer la progression totale" check box sets the property.
-    ''' A download that fails (network error, bad address) ends as a cancel: the partial file is deleted and Canceled is raised.
+    ''' A download that fails (network error, bad address, file cut short of its announced length) ends as a cancel: the partial file is deleted and Canceled is raised.
     ''' </summary>
     Public Class FileDownloader
 
@@ -210,6 +210,7 @@ Namespace Bn.Classes
                             Loop
                         End Using
                     End Using
+                    If _CurrentFileProgress < _CurrentFileSize Then _cancel = True
                     If _cancel Then Exit For
                     downloaded.Add(target)
                     partialFile = Nothing
