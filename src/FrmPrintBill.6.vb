@@ -6,7 +6,7 @@ Partial Public Class FrmPrintBill
     ''' One bill: the amount, its words and the due date of the main window.
     ''' </summary>
     Private Sub PrintBill_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintBill.PrintPage
-        Draw_Bill(e.Graphics, Replace(Me.TxtMontant.Text, ".", ","), Me.TxtMontantLetter.Text, Me.DTPEch.Value.ToShortDateString)
+        Draw_Bill(e, Replace(Me.TxtMontant.Text, ".", ","), Me.TxtMontantLetter.Text, Me.DTPEch.Value.ToShortDateString)
     End Sub
 
     ''' <summary>
@@ -14,14 +14,22 @@ Partial Public Class FrmPrintBill
     ''' its row before each Print.
     ''' </summary>
     Private Sub PrintMultiBill_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintMultiBill.PrintPage
-        Draw_Bill(e.Graphics, Replace(ClassCon.StrMnt, ".", ","), ClassCon.StrLetter, ClassCon.StrDateEch)
+        Draw_Bill(e, Replace(ClassCon.StrMnt, ".", ","), ClassCon.StrLetter, ClassCon.StrDateEch)
     End Sub
 
     ''' <summary>
     ''' Draws the fields the preview shows at the "x/y" positions of the layout model id_param,
-    ''' shifted by the global offset strGlobalXY.
+    ''' shifted by the global offset strGlobalXY. The positions are in Windows' printing units,
+    ''' hundredths of an inch from the margins; Mono's printer graphics draw in points from the
+    ''' paper's corner, so there they are moved and scaled to land where Windows prints them.
     ''' </summary>
-    Private Sub Draw_Bill(ByVal g As Graphics, ByVal strMnt As String, ByVal strLetter As String, ByVal strDateEch As String)
+    Private Sub Draw_Bill(ByVal e As PrintPageEventArgs, ByVal strMnt As String, ByVal strLetter As String, ByVal strDateEch As String)
+        Dim k As Single = 1
+        Dim origin As PointF
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.PageSettings IsNot Nothing Then
+            k = 0.72F
+            origin = New PointF(e.MarginBounds.Left * k, e.MarginBounds.Top * k)
+        End If
         Dim N As Decimal = Decimal.Round(CDec(strMnt), 3)
         Dim strAmount As String = "#" & Replace(N.ToString(If(N >= 1000, "####### ##0.000", "0.000")), ",", ".")
         Dim strTier As String = If(My.Settings.str_type = "Émetteur", Me.CmbTier.Text, Me.LblCompany.Text)
@@ -68,7 +76,7 @@ Partial Public Class FrmPrintBill
                 For Each field In Fields
                     Dim xy() As String = Convert.ToString(positions(field.Key)).Split("/"c)
                     If xy.Length = 2 Then
-                        g.DrawString(field.Value, f, Brushes.Black, CSng(Val(xy(0)) + Val(strGlobalXY(0))), CSng(Val(xy(1)) + Val(strGlobalXY(1))))
+                        e.Graphics.DrawString(field.Value, f, Brushes.Black, origin.X + k * CSng(Val(xy(0)) + Val(strGlobalXY(0))), origin.Y + k * CSng(Val(xy(1)) + Val(strGlobalXY(1))))
                     End If
                 Next
             End Using

@@ -32,22 +32,30 @@ Public Class PrintTests
     <Fact>
     Public Sub Print_page_draws_the_fields_at_the_layout_positions_shifted_by_the_offset()
         Dim page As New Bitmap(1000, 600)
+        Dim printed As New Bitmap(1000, 600)
         TestSupport.OnUi(Sub()
                              Dim main = MainWithTierAndAgency()
                              main.TxtMontant.Text = "1250.750"
                              TestSupport.Scalar("update TblParamBill set mnt1xy='100/400' where idparam=1")
                              ClassCon.strGlobalXY = {"0", "30"}
-                             Using g = Graphics.FromImage(page)
-                                 g.Clear(Color.White)
-                                 Dim args As New PrintPageEventArgs(g, New Rectangle(0, 0, 1000, 600), New Rectangle(0, 0, 1000, 600), Nothing)
-                                 GetType(PrintBill.FrmPrintBill).GetMethod("PrintBill_PrintPage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main, New Object() {main.PrintBill, args})
-                             End Using
+                             ' A printer's page (with page settings) on Mono is drawn in points from the paper's corner.
+                             For Each args In {Tuple.Create(page, New Rectangle(0, 0, 1000, 600), CType(Nothing, PageSettings)),
+                                               Tuple.Create(printed, New Rectangle(100, 100, 969, 627), New PageSettings())}
+                                 Using g = Graphics.FromImage(args.Item1)
+                                     g.Clear(Color.White)
+                                     GetType(PrintBill.FrmPrintBill).GetMethod("PrintBill_PrintPage", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(main,
+                                         New Object() {main.PrintBill, New PrintPageEventArgs(g, args.Item2, New Rectangle(0, 0, 1169, 827), args.Item3)})
+                                 End Using
+                             Next
                              ClassCon.strGlobalXY = {"0", "0"}
                          End Sub)
         Assert.True(HasInk(page, New Rectangle(100, 432, 60, 10)))
         Assert.False(HasInk(page, New Rectangle(0, 380, 380, 48)))
         ' The agency's name at its default position 835/360, shifted.
         Assert.True(HasInk(page, New Rectangle(835, 392, 40, 10)))
+        ' There the fields land where Windows prints them: 1-inch margins plus 0.72 points per unit.
+        Assert.True(HasInk(printed, New Rectangle(144, 382, 40, 10)))
+        Assert.True(HasInk(printed, New Rectangle(673, 353, 30, 10)))
     End Sub
 
     <Fact>
