@@ -100,33 +100,23 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub A_wrong_administration_password_is_refused()
-        Dim texts = TestSupport.Dialogs(MsgBoxResult.Ok,
-            Sub()
-                TestSupport.FreshDatabase()
-                Dim f = PrintBill.My.MyProject.Forms.FrmConnection
-                f.Show()
-                f.TxtPassword.Text = "admin"
-                f.BtnValider.PerformClick()
-                f.Hide()
-            End Sub)
-        Assert.Equal({"Vérifier le mot de passe"}, texts.ToArray())
-    End Sub
-
-    <Fact>
-    Public Sub Administration_draws_the_activation_state()
+    Public Sub Administration_refuses_a_wrong_password_and_shows_the_activation_state()
         Dim state As String = Nothing
         Dim redPixels As Integer = 0
-        TestSupport.Dialogs(MsgBoxResult.Cancel,
+        Dim texts = TestSupport.Dialogs(MsgBoxResult.Cancel,
             Sub()
                 TestSupport.FreshDatabase()
                 Dim f = PrintBill.My.MyProject.Forms.FrmConnection
                 f.Show()
-                f.TxtPassword.Text = "osp2014"
-                f.BtnValider.PerformClick()
+                For Each password In {"admin", "osp2014"}
+                    f.TxtPassword.Text = password
+                    f.BtnValider.PerformClick()
+                Next
             End Sub,
-            Sub(admin)
-                Dim label = CType(admin, PrintBill.FrmAdmin).LblVersion
+            Sub(shown)
+                Dim admin = TryCast(shown, PrintBill.FrmAdmin)
+                If admin Is Nothing Then Return
+                Dim label = admin.LblVersion
                 state = label.Text
                 Using picture As New Bitmap(label.Width, label.Height), g = Graphics.FromImage(picture)
                     GetType(Control).GetMethod("OnPaint", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(label, New Object() {New PaintEventArgs(g, label.ClientRectangle)})
@@ -138,6 +128,7 @@ Public Class SettingsTests
                     Next
                 End Using
             End Sub)
+        Assert.Equal("Vérifier le mot de passe", texts(0))
         Assert.Equal("Application non activée", state)
         Assert.True(redPixels > 20, "the state label drew " & redPixels & " red pixels")
     End Sub
