@@ -56,7 +56,6 @@ Public Class HistoryTests
         Return Column(grid, "mntbill").Select(Function(v) CDec(v)).ToArray()
     End Function
 
-    ''' <summary>Clicks a control the way a mouse click ends, through its OnClick.</summary>
     ''' <summary>Clicks OK in the "Filtrage" dialog with one date, or with two.</summary>
     Private Shared Sub FilterDates(ByVal first As Date, Optional ByVal last As Date? = Nothing)
         Dim forms = PrintBill.My.MyProject.Forms
