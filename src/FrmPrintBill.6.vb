@@ -21,13 +21,16 @@ Partial Public Class FrmPrintBill
     ''' Draws the fields the preview shows at the "x/y" positions of the layout model id_param,
     ''' shifted by the global offset strGlobalXY. The positions are in Windows' printing units,
     ''' hundredths of an inch from the margins; Mono's printer graphics draw in points from the
-    ''' paper's corner, so there they are moved and scaled to land where Windows prints them.
+    ''' paper's corner (and size a font in points as if at 96 dpi), so there they are moved and
+    ''' scaled, and the font is sized in those points, to land where and as Windows prints them.
     ''' </summary>
     Private Sub Draw_Bill(ByVal e As PrintPageEventArgs, ByVal strMnt As String, ByVal strLetter As String, ByVal strDateEch As String)
         Dim k As Single = 1
         Dim origin As PointF
+        Dim unit As GraphicsUnit = GraphicsUnit.Point
         If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso e.PageSettings IsNot Nothing Then
             k = 0.72F
+            unit = GraphicsUnit.World
             origin = New PointF(e.MarginBounds.Left * k, e.MarginBounds.Top * k)
         End If
         Dim N As Decimal = Decimal.Round(CDec(strMnt), 3)
@@ -72,7 +75,7 @@ Partial Public Class FrmPrintBill
         layout.Parameters.AddWithValue("@idparam", My.Settings.id_param)
         Dim positions = layout.ExecuteReader()
         If positions.Read() Then
-            Using f As New Font("Arial", 9)
+            Using f As New Font("Arial", 9, FontStyle.Regular, unit)
                 For Each field In Fields
                     Dim xy() As String = Convert.ToString(positions(field.Key)).Split("/"c)
                     If xy.Length = 2 Then

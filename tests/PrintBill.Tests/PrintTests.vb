@@ -56,6 +56,8 @@ Public Class PrintTests
         ' There the fields land where Windows prints them: 1-inch margins plus 0.72 points per unit.
         Assert.True(HasInk(printed, New Rectangle(144, 382, 40, 10)))
         Assert.True(HasInk(printed, New Rectangle(673, 353, 30, 10)))
+        ' In a 9-point font there too: "BIAT Ariana" ends before x=725 (a third larger, it reaches 736).
+        Assert.False(HasInk(printed, New Rectangle(725, 340, 30, 30)))
     End Sub
 
     <Fact>
