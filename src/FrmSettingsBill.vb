@@ -29,6 +29,14 @@ Public Class FrmSettingsBill
         GlobalxyTextBox.Text = My.Settings.str_globalxy
     End Sub
 
+    Private Sub TblParamBillBindingSource_ListChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TblParamBillBindingSource.ListChanged
+        ' Mono stays on the current row when a model is added, or saved and sorted elsewhere: show
+        ' that model, as Windows does.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            Me.TblParamBillBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
     Private Sub CmdDefaultParamBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdDefaultParamBill.Click
         ' An id of "-1" or an empty id is never stored as the default layout.
         If IdparamTextBox.Text <> "-1" And IdparamTextBox.Text <> "" Then

@@ -274,7 +274,7 @@ Public Class HistoryTests
     <Fact>
     Public Sub Layout_settings_set_the_default_model_fill_default_positions_and_save_the_offset()
         Dim caption As String = Nothing, newCode As String = Nothing
-        Dim idAfterNew As String = Nothing
+        Dim idAfterNew As String = Nothing, shown As String = Nothing
         Dim texts = TestSupport.Dialogs(MsgBoxResult.Ok,
             Sub()
                 TestSupport.FreshDatabase()
@@ -295,11 +295,13 @@ Public Class HistoryTests
 
                     ' A model not saved yet has no code of its own and cannot become the default.
                     f.BindingNavigatorAddNewItem.PerformClick()
-                    ' Mono's BindingSource.AddNew stays on the current row: go to the new one.
-                    f.BindingNavigatorMoveLastItem.PerformClick()
                     newCode = f.IdparamTextBox.Text
                     f.CmdDefaultParamBill.PerformClick()
                     idAfterNew = PrintBill.My.MySettings.Default.id_param
+                    ' What is typed then goes into the new model, which stays shown once saved.
+                    f.Lib_paramTextBox.Text = "Modèle 3"
+                    f.TblParamBillBindingNavigatorSaveItem.PerformClick()
+                    shown = f.Lib_paramTextBox.Text
                 Finally
                     f.Close()
                 End Try
@@ -315,6 +317,8 @@ Public Class HistoryTests
         Assert.Equal("710/135", TestSupport.Scalar("select ville1xy from TblParamBill where idparam=2"))
         Assert.Equal("400/480", TestSupport.Scalar("select msgxy from TblParamBill where idparam=2"))
         Assert.Equal("835/380", TestSupport.Scalar("select adragcxy from TblParamBill where idparam=2"))
+        Assert.Equal("Modèle 3", shown)
+        Assert.Equal(3, TestSupport.Count("select count(*) from TblParamBill where lib_param in ('Modèle 1','Modèle 2','Modèle 3')"))
         Assert.Equal("12/-7", PrintBill.My.MySettings.Default.str_globalxy)
         Assert.Equal({"12", "-7"}, globalXY)
     End Sub
