@@ -250,6 +250,7 @@ Public Class FrmAdmin
                 My.Computer.FileSystem.WriteAllBytes(System.AppDomain.CurrentDomain.BaseDirectory & "PrintBill.mdb", My.Resources.PrintBill, False)
                 My.Settings.str_db_path = Nothing
                 My.Settings.Save()
+                Me.LblDBLoacation.Text = Application.StartupPath
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Base de données", MessageBoxButtons.OK, MessageBoxIcon.Error)
