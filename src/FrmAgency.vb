@@ -54,9 +54,9 @@ Public Class FrmAgency
                 Try
                     With mycommand
                         .Connection = sqlcon
-                        ' The new code is taken as the highest idagc after the insert. If this
+                        ' The new code is the identity that this connection's insert generated. If this
                         ' read fails, the error is swallowed and the message shows an empty code.
-                        .CommandText = "select max(idagc) from TblAgency"
+                        .CommandText = "select @@IDENTITY"
                         SQLread = mycommand.ExecuteReader
                         While SQLread.Read
                             id = SQLread(0).ToString
@@ -318,10 +318,11 @@ Public Class FrmAgency
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rect As Rectangle = New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         ' The brush covers the whole picture box so the gradient spans the drawn text.
-        Dim lgbrush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
-        lgbrush.RotateTransform(a)
-        ' Dessiner la chaine
-        e.Graphics.DrawString("Agences", New Font("Calibri", 38, FontStyle.Bold), lgbrush, 0, 0)
+        Using lgbrush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical), fnt As New Font("Calibri", 38, FontStyle.Bold)
+            lgbrush.RotateTransform(a)
+            ' Dessiner la chaine
+            e.Graphics.DrawString("Agences", fnt, lgbrush, 0, 0)
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
 #End Region

@@ -78,7 +78,9 @@ Namespace Global.System.Data.OleDb
                 Throw New InvalidOperationException("La connexion n'est pas ouverte.")
             End If
             Dim cmd As SqliteCommand = _connection.Inner.CreateCommand()
-            cmd.CommandText = CommandText
+            ' Jet's "@@IDENTITY", the last number its connection gave a new row, is SQLite's
+            ' last_insert_rowid().
+            cmd.CommandText = Replace(CommandText, "@@IDENTITY", "last_insert_rowid()", 1, -1, CompareMethod.Text)
             For Each p As OleDbParameter In _parameters
                 Dim inner As New SqliteParameter()
                 inner.Value = If(p.Value Is Nothing, DBNull.Value, p.Value)
