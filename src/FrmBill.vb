@@ -83,11 +83,14 @@ Public Class FrmBill
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
-        Dim brush As New Drawing2D.LinearGradientBrush(rect, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical)
-        ' The gradient is rotated by the counter, so the banner colors turn a little on every
-        ' repaint.
-        brush.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Lettres de change", New Font("Calibri", 38, FontStyle.Bold), brush, 0, 0)
+        Using brush As New Drawing2D.LinearGradientBrush(rect, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical)
+            ' The gradient is rotated by the counter, so the banner colors turn a little on every
+            ' repaint.
+            brush.RotateTransform(ClassCon.a)
+            Using fnt As New Font("Calibri", 38, FontStyle.Bold)
+                e.Graphics.DrawString("Lettres de change", fnt, brush, 0, 0)
+            End Using
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
     Private Sub FrmBill_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
