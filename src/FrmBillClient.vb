@@ -84,6 +84,8 @@ Public Class FrmBillClient
         brushColor.RotateTransform(ClassCon.a)
         Dim myfont = New Font("Calibri", 38, FontStyle.Bold)
         e.Graphics.DrawString("Lettres de change", myfont, brushColor, 0, 0)
+        myfont.Dispose()
+        brushColor.Dispose()
         e.Graphics.RotateTransform(-90)
 
     End Sub
