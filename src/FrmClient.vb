@@ -318,9 +318,10 @@ Public Class FrmClient
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim Rectangle As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
-        Dim Brush As New LinearGradientBrush(Rectangle, Color.White, Color.Red, LinearGradientMode.Vertical)
-        Brush.RotateTransform(ClassCon.a)
-        e.Graphics.DrawString("Clients", New Font("Calibri", 38, FontStyle.Bold), Brush, 0, 0)
+        Using Brush As New LinearGradientBrush(Rectangle, Color.White, Color.Red, LinearGradientMode.Vertical), PenduFont As New Font("Calibri", 38, FontStyle.Bold)
+            Brush.RotateTransform(ClassCon.a)
+            e.Graphics.DrawString("Clients", PenduFont, Brush, 0, 0)
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
     Private Sub BindingNavigatorCountItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorCountItem.TextChanged
