@@ -101,7 +101,9 @@ Partial Public Class FrmDownloader
             streamwriter3.Write(Bn.Classes.ClassCon.strSauveParam.ToString & Environment.NewLine)
             streamwriter3.Close()
         Catch ex As Exception
-
+            lblStatus.Text = ex.Message
+            MessageBox.Show(ex.Message, My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         If My.Settings.auto_update = Nothing Then
             If (System.IO.Directory.Exists(My.Settings.str_startup_path)) Then
