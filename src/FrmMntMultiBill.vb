@@ -10,9 +10,10 @@ Public Class FrmMntMultiBill
         Dim lst As ListViewItem
         Dim _mnt As Decimal
         Dim Resultat As Decimal
-        ' The dot becomes a comma before the implicit conversion, which parses with the current
+        ' The dot becomes the decimal separator of the current culture before parsing with that
         ' culture.
-        _mnt = Replace(TxtMontant.Text.ToString, ".", ",")
+        If Not Decimal.TryParse(Replace(TxtMontant.Text.ToString, ".", Sep), _mnt) Then Exit Sub
+        If _mnt <> Decimal.Round(_mnt, 3) Then Me.TxtMontant.Text = Decimal.Round(_mnt, 3).ToString("f3", Globalization.CultureInfo.InvariantCulture)
         ' Keeps three decimals for millimes, e.g. 12.3456 becomes 12.346.
         _mnt = Decimal.Round(_mnt, 3).ToString("f3")
 
@@ -67,6 +68,7 @@ Public Class FrmMntMultiBill
         ' This assignment raises TextChanged again.
         If (Me.TxtMontant.Text = Sep) Then
             Me.TxtMontant.Text = "0" + Sep
+            Me.TxtMontant.SelectionStart = Me.TxtMontant.Text.Length
         Else
             If Not IsNumeric(Trim(Me.TxtMontant.Text)) Then
                 If Len(Me.TxtMontant.Text) < 1 Then

@@ -127,6 +127,7 @@ Public Class PrintTests
     Public Sub Series_plan_splits_the_amount_tracks_the_difference_and_asks_for_a_row_to_redate()
         Dim rows As New List(Of String())
         Dim difference As String = Nothing
+        Dim edited As String() = Nothing
         Dim refused As List(Of String) = Nothing
         TestSupport.Dialogs(MsgBoxResult.Ok,
             Sub()
@@ -151,9 +152,10 @@ Public Class PrintTests
                     Sub(amount)
                         Dim edit = TryCast(amount, PrintBill.FrmMntMultiBill)
                         If edit Is Nothing Then Return
-                        edit.TxtMontant.Text = "300"
+                        edit.TxtMontant.Text = "299.9996"
                         edit.BtnOK.PerformClick()
                     End Sub)
+                edited = {series.LVMultiBill.Items(2).SubItems(0).Text, series.LVMultiBill.Items(2).SubItems(1).Text}
                 difference = series.LblDiff.Text
                 refused = TestSupport.Dialogs(MsgBoxResult.Ok, Sub()
                                                                    series.BtnEditDate.PerformClick()
@@ -163,6 +165,8 @@ Public Class PrintTests
         Assert.Equal({"333,333", "333,333", "333,334"}, rows.Select(Function(r) r(0)).ToArray())
         Assert.StartsWith("TROIS CENT TRENTE-TROIS DINARS 333 MILLIMES", rows(0)(1))
         Assert.Equal({"31/01/2027", "28/02/2027", "31/03/2027"}, rows.Select(Function(r) r(2)).ToArray())
+        ' The amount is rounded to millimes, and its words with it.
+        Assert.Equal({"300,000", "TROIS CENTS DINARS"}, edited)
         Assert.Equal("33,334", difference)
         Assert.Equal({"Selectionner la date à modifier", "Vérifier les montants"}, refused.ToArray())
         Assert.Equal(0, CInt(TestSupport.Scalar("select count(*) from TblBill")))
