@@ -130,6 +130,10 @@ Partial Public Class FrmPrintBill
         ' Both "." and "," become the culture separator so that CDbl, which reads the current
         ' culture, accepts either form: "12.5" and "12,5" both give 12.5.
         Montant = (Replace(Montant, ",", Sep))
+        If Not IsNumeric(Montant) Then
+            Me.TxtMontantLetter.Text = ""
+            Exit Sub
+        End If
 
         If My.Settings.mnt_ltr = Nothing Then
             Get_Dec()
@@ -147,7 +151,7 @@ Partial Public Class FrmPrintBill
             MsgBox("Vous devez choisir l'imprimante !!!", MsgBoxStyle.Information, My.Application.Info.Title)
             Exit Sub
         End If
-        If Me.TxtMontant.Text = Nothing Or Val(TxtMontant.Text) = "0" Then
+        If Me.TxtMontant.Text = Nothing Or Val(TxtMontant.Text) = "0" Or Not IsNumeric(Replace(TxtMontant.Text, ".", Sep)) Then
             MsgBox("Ajouter le montant", MsgBoxStyle.Information, My.Application.Info.Title)
             Me.TxtMontant.Focus()
             Exit Sub
@@ -195,7 +199,7 @@ Partial Public Class FrmPrintBill
                 Exit Sub
             End If
             ' A series needs at least two instalments. One instalment is the single-bill case.
-            If CDbl(Me.TxtNbrEch.Text) <= 1 Then
+            If Not IsNumeric(Me.TxtNbrEch.Text) OrElse CDbl(Me.TxtNbrEch.Text) <= 1 Then
                 MsgBox("Nombre d'échéances insuffisant", MsgBoxStyle.Information, My.Application.Info.Title)
                 Me.TxtNbrEch.Focus()
                 Exit Sub
@@ -241,6 +245,9 @@ Partial Public Class FrmPrintBill
                     Else
                     End If
                 End If
+                ' The bill and its words take the amount rounded to millimes, as the figure is printed.
+                Dim N As Decimal = Replace(Me.TxtMontant.Text, ".", Sep)
+                If N <> Decimal.Round(N, 3) Then Me.TxtMontant.Text = Decimal.Round(N, 3).ToString("f3", Globalization.CultureInfo.InvariantCulture)
                 Call Envoyer()
                 ' StandardPrintController prints without the progress dialog.
                 Dim c As New System.Drawing.Printing.StandardPrintController()
@@ -275,6 +282,7 @@ Partial Public Class FrmPrintBill
         ' runs once more and stops.
         If Me.TxtMontant.Text = Sep Then
             Me.TxtMontant.Text = "0" & Sep
+            Me.TxtMontant.SelectionStart = Me.TxtMontant.Text.Length
         ElseIf Not IsNumeric(Trim(Me.TxtMontant.Text)) Then
             If Len(Me.TxtMontant.Text) < 1 Then
             Else

@@ -70,6 +70,9 @@ Public Class PrintTests
                 PrintBill.My.MySettings.Default.printer_default = "PDF"
                 main.TxtMontant.Text = "0"
                 main.BtnPrint.PerformClick()
+                ' Two dots are no amount.
+                main.TxtMontant.Text = "1.2.3"
+                main.BtnPrint.PerformClick()
                 main.TxtMontant.Text = "10"
                 main.CmbAgency.SelectedIndex = -1
                 main.BtnPrint.PerformClick()
@@ -89,7 +92,7 @@ Public Class PrintTests
                 PrintBill.My.MySettings.Default.product_key = "TR-TEST"
                 main.BtnPrint.PerformClick()
             End Sub)
-        Assert.Equal(New String() {"Vous devez choisir l'imprimante !!!", "Ajouter le montant", "Ajouter l'agence", "Vérifier la date",
+        Assert.Equal(New String() {"Vous devez choisir l'imprimante !!!", "Ajouter le montant", "Ajouter le montant", "Ajouter l'agence", "Vérifier la date",
                                    "Ajouter le nombre d'échéances", "Nombre d'échéances insuffisant",
                                    "Version d'essai,Vous pouvez pas ajouter d'autres lettres de change"}, texts.ToArray())
         Assert.Equal(20, CInt(TestSupport.Scalar("select count(*) from TblBill")))
