@@ -155,7 +155,7 @@ Partial Public Class FrmPrintBill
 
     Private Sub BtnPreviewBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPreviewBill.Click
         ' Val returns a Double, so "0", "0.0" or "0.000" are all rejected as zero.
-        If Me.TxtMontant.Text = Nothing Or Val(Me.TxtMontant.Text) = "0" Then
+        If Me.TxtMontant.Text = Nothing Or Val(Me.TxtMontant.Text) = "0" Or Not IsNumeric(Replace(Me.TxtMontant.Text, ".", Sep)) Then
             MsgBox("Ajouter le montant", MsgBoxStyle.Information, My.Application.Info.Title)
             Me.TxtMontant.Focus()
             Exit Sub
@@ -186,11 +186,12 @@ Partial Public Class FrmPrintBill
         End If
         Envoyer()
         ' The implicit String-to-Decimal conversion follows the current culture, so the dot typed
-        ' in the box is swapped for a comma first.
-        Dim N As Decimal = Replace(TxtMontant.Text.ToString, ".", ",")
+        ' in the box is swapped for the culture's separator first.
+        Dim N As Decimal = Replace(TxtMontant.Text.ToString, ".", Sep)
         ' Round to three decimals (millimes), then re-parse the "f3" text so N keeps exactly three
         ' decimals: 12.3456 becomes 12.346.
         Dim R As Decimal = Decimal.Round(N, 3)
+        If R <> N Then Me.TxtMontant.Text = R.ToString("f3", Globalization.CultureInfo.InvariantCulture)
         N = R.ToString("f3")
         ' N keeps three decimals, so a length above 7 means at least 1000. The grouping format
         ' gives 1234.5 as "#1 234.500", while 12.5 stays "#12.500". The Replace turns the
