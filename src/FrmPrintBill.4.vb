@@ -67,8 +67,9 @@ Partial Public Class FrmPrintBill
         Dim int_st As Decimal
         Dim d_temp As Decimal
         Dim temp As Decimal
-        ' CDec follows the current culture, so a typed dot is turned into a comma before parsing.
-        temp = CDec(Replace(TxtMontant.Text.ToString, ".", ",", 1, -1, CompareMethod.Binary))
+        ' CDec follows the current culture, so a typed dot is turned into the culture's decimal
+        ' separator before parsing.
+        temp = CDec(Replace(TxtMontant.Text.ToString, ".", Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, 1, -1, CompareMethod.Binary))
 
         FrmMultiBill.TxtMnt.Text = Decimal.Round(temp, 3).ToString("f3")
         FrmMultiBill.TxtDate.Text = DTPDate.Value.ToLongDateString
@@ -95,7 +96,7 @@ Partial Public Class FrmPrintBill
 
             ' Each instalment is the total divided by the count, rounded to 3 decimals. For 100 in
             ' 3 instalments, each is 33.333, and the rounded sum reaches 99.999.
-            int_st = Replace(TxtMontant.Text.ToString, ".", ",", 1, -1, CompareMethod.Binary) / TxtNbrEch.Text
+            int_st = temp / TxtNbrEch.Text
             int_st = CDec(Decimal.Round(int_st, 3).ToString("f3"))
             total_int_st = total_int_st + int_st
             ' Index 0 is monthly, 1 is every 15 days and 2 is every 10 days. With no periodicity
@@ -114,7 +115,7 @@ Partial Public Class FrmPrintBill
                 ' The last instalment absorbs the rounding gap. total_int_st already includes the
                 ' last share, so d_temp = 100 - 99.999 = 0.001 and the last bill is 33.334. The
                 ' bills then add up exactly to the total.
-                d_temp = Replace(TxtMontant.Text.ToString, ".", ",", 1, -1, CompareMethod.Binary) - total_int_st
+                d_temp = temp - total_int_st
                 Sep = Application.CurrentCulture.NumberFormat.NumberDecimalSeparator
                 ' These three values are set before each Envoyer_Multi_Bill call, which passes
                 ' them on to EnTexte.

@@ -6,7 +6,7 @@ Partial Public Class FrmPrintBill
     ''' One bill: the amount, its words and the due date of the main window.
     ''' </summary>
     Private Sub PrintBill_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintBill.PrintPage
-        Draw_Bill(e, Replace(Me.TxtMontant.Text, ".", ","), Me.TxtMontantLetter.Text, Me.DTPEch.Value.ToShortDateString)
+        Draw_Bill(e, Replace(Me.TxtMontant.Text, ".", Sep), Me.TxtMontantLetter.Text, Me.DTPEch.Value.ToShortDateString)
     End Sub
 
     ''' <summary>
@@ -14,7 +14,7 @@ Partial Public Class FrmPrintBill
     ''' its row before each Print.
     ''' </summary>
     Private Sub PrintMultiBill_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintMultiBill.PrintPage
-        Draw_Bill(e, Replace(ClassCon.StrMnt, ".", ","), ClassCon.StrLetter, ClassCon.StrDateEch)
+        Draw_Bill(e, Replace(ClassCon.StrMnt, ".", Sep), ClassCon.StrLetter, ClassCon.StrDateEch)
     End Sub
 
     ''' <summary>
