@@ -47,9 +47,9 @@ Public Class FrmSaveCompany
         ' In VB, comparing with Nothing treats it as an empty string, so this means "text is not
         ' empty".
         If Lib_SocTextBox.Text <> Nothing Then
-            ' Clear removes the errors on every box, but only this box's mandatory icon is shown
-            ' again.
+            ' Clear removes the errors on every box, so every mandatory icon is shown again.
             Me.ErrorProvider1.Clear()
+            PicMandatoryField1.Show()
             PicMandatoryField2.Show()
         End If
     End Sub
@@ -165,6 +165,7 @@ Public Class FrmSaveCompany
         If Me.Cod_socTextBox.Text <> Nothing Then
             Me.ErrorProvider1.Clear()
             PicMandatoryField1.Show()
+            PicMandatoryField2.Show()
         End If
     End Sub
 
