@@ -151,7 +151,7 @@ Public Class FrmUsers
             MsgBox("Seuls les administrateurs peuvent effectuer des modifications", MsgBoxStyle.Critical, "Attention")
         Else
             FrmSaveUsers.CmdSave.Tag = "ADD"
-            FrmSaveUsers.Icon = New Drawing.Icon(Application.StartupPath & "\addico.ico")
+            Set_Dialog_Icon(FrmSaveUsers, "\addico.ico")
             FrmSaveUsers.TxtCodeUser.Text = "Code automatique"
             FrmSaveUsers.TxtUsername.Text = Nothing
             FrmSaveUsers.TxtPassword.Text = Nothing
@@ -168,7 +168,7 @@ Public Class FrmUsers
         If FrmPrintBill.LblRole.Text = "Utilisateur" Then
             MsgBox("Seuls les administrateurs peuvent effectuer des modifications", MsgBoxStyle.Critical, "Attention")
         Else
-            FrmSaveUsers.Icon = New Drawing.Icon(Application.StartupPath & "\editico.ico")
+            Set_Dialog_Icon(FrmSaveUsers, "\editico.ico")
             With Me.TblUserDataGridView
                 FrmSaveUsers.TxtCodeUser.Text = .SelectedCells(0).Value.ToString
                 FrmSaveUsers.TxtUsername.Text = .SelectedCells(1).Value.ToString
@@ -258,9 +258,12 @@ Public Class FrmUsers
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
-        Dim brush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
-        brush.RotateTransform(a)
-        e.Graphics.DrawString("Utilisateurs", New Font("Calibri", 38, FontStyle.Bold), brush, 0, 0)
+        Using brush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
+            brush.RotateTransform(a)
+            Using fnt As New Font("Calibri", 38, FontStyle.Bold)
+                e.Graphics.DrawString("Utilisateurs", fnt, brush, 0, 0)
+            End Using
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
 

@@ -74,6 +74,20 @@ Namespace Bn.Classes
             Return TimeSpan.FromSeconds(Math.Round(seconds)).ToString()
         End Function
 
+        Private DialogIcons As New Dictionary(Of Form, Icon)
+
+        ''' <summary>
+        ''' Gives a dialog the icon read from fileName in the startup folder, and disposes the icon
+        ''' that an earlier call gave it.
+        ''' </summary>
+        Public Sub Set_Dialog_Icon(ByVal dialog As Form, ByVal fileName As String)
+            Dim OldIcon As Icon = Nothing
+            DialogIcons.TryGetValue(dialog, OldIcon)
+            DialogIcons(dialog) = New Icon(Application.StartupPath & fileName)
+            dialog.Icon = DialogIcons(dialog)
+            If OldIcon IsNot Nothing Then OldIcon.Dispose()
+        End Sub
+
     End Module
 
 End Namespace
