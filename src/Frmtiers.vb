@@ -231,9 +231,10 @@ Partial Public Class Frmtiers
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim Rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
-        Dim degrader As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(Rect, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical)
-        degrader.RotateTransform(a)
-        e.Graphics.DrawString("Bénéficiaires", New Font("Calibri", 34, FontStyle.Bold), degrader, 0, 0)
+        Using degrader As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(Rect, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical), police As New Font("Calibri", 34, FontStyle.Bold)
+            degrader.RotateTransform(a)
+            e.Graphics.DrawString("Bénéficiaires", police, degrader, 0, 0)
+        End Using
         e.Graphics.RotateTransform(-90)
     End Sub
 
