@@ -12,13 +12,13 @@ Namespace My
                 ' a write.
                 If File.Exists(System.AppDomain.CurrentDomain.BaseDirectory + "PrintBill.mdb") = True Then
                 ElseIf MySettings.Default.str_db_path = Nothing Then
-                    ' False overwrites rather than appends. Write errors are swallowed by the
-                    ' empty Catch.
+                    ' False overwrites rather than appends. Write errors are reported by the
+                    ' Catch below.
                     My.Computer.FileSystem.WriteAllBytes(System.AppDomain.CurrentDomain.BaseDirectory + "PrintBill.mdb", My.Resources.PrintBill, False)
                 End If
 
             Catch ex As Exception
-
+                MsgBox("La base de données n'a pas pu être écrite : " & ex.Message, MsgBoxStyle.Exclamation, My.Application.Info.Title)
             End Try
 
             'preload saved settings
