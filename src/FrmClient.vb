@@ -51,9 +51,9 @@ Public Class FrmClient
                     Try
                         With ClassCon.mycommand
                             .Connection = ClassCon.sqlcon
-                            ' The new code is read back as the largest cod_client and is only
-                            ' shown to the user.
-                            .CommandText = "select max(cod_client) from TblClient"
+                            ' The new code is read back as the identity that this connection's
+                            ' insert generated and is only shown to the user.
+                            .CommandText = "select @@IDENTITY"
                         End With
                         ClassCon.SQLread = ClassCon.mycommand.ExecuteReader
                         While ClassCon.SQLread.Read

@@ -39,7 +39,7 @@ Public Class FrmUsers
                         Dim query1 As OleDb.OleDbCommand
                         query1 = mycommand
                         query1.Connection = sqlcon
-                        query1.CommandText = "select max(IdUser) from tbluser"
+                        query1.CommandText = "select @@IDENTITY"
                         query1 = Nothing
                         SQLread = mycommand.ExecuteReader
                         While SQLread.Read

@@ -39,12 +39,12 @@ Partial Public Class Frmtiers
 
                     '---------Récuperation auto du dernier code tiers----------------------------------------------------------
                     NewCode = Nothing
-                    ' The new code is taken as the highest idtier. Any error here is ignored, and
-                    ' the message then shows no code.
+                    ' The new code is the identity that this connection's insert generated. Any
+                    ' error here is ignored, and the message then shows no code.
                     Try
                         With mycommand
                             .Connection = SQLCon
-                            .CommandText = ("select max(idtier) from TblTier")
+                            .CommandText = ("select @@IDENTITY")
                         End With
                         SQLread = mycommand.ExecuteReader
                         While SQLread.Read
