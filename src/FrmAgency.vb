@@ -211,7 +211,7 @@ Public Class FrmAgency
     Private Sub CmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAdd.Click
         FrmSaveAgency.CmdSave.Tag = "ADD"
         ' The icon is read from the startup folder; a missing file throws here, outside any Try.
-        FrmSaveAgency.Icon = New Drawing.Icon(Application.StartupPath & "\addico.ico")
+        Set_Dialog_Icon(FrmSaveAgency, "\addico.ico")
         FrmSaveAgency.TxtCodeAgence.Text = "Code automatique"
         FrmSaveAgency.TxtLibelle.Text = Nothing
         FrmSaveAgency.TxtAdrAgency.Text = Nothing
@@ -222,7 +222,7 @@ Public Class FrmAgency
     End Sub
     'MODIFICATION
     Private Sub CmdEdit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdEdit.Click
-        FrmSaveAgency.Icon = New Drawing.Icon(Application.StartupPath & "\editico.ico")
+        Set_Dialog_Icon(FrmSaveAgency, "\editico.ico")
         With Me.TblAgencyDataGridView ' chargement des données dans la page de modification
             ' Cells 0 to 4 follow the grid column order; ToString throws if a row's value is
             ' Nothing.

@@ -289,7 +289,7 @@ Public Class FrmBill
     Private Sub CmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdit.Click
         ' The icon file must exist in the application's startup folder, or the Icon constructor
         ' throws before the dialog opens.
-        FrmSaveBill.Icon = New System.Drawing.Icon(System.Windows.Forms.Application.StartupPath & "\editico.ico")
+        Set_Dialog_Icon(FrmSaveBill, "\editico.ico")
 
         With V_BillDataGridView
             ' Index 10 is expected to be the commenttier cell, the eleventh column in the grid's

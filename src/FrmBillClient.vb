@@ -258,7 +258,7 @@ Public Class FrmBillClient
 
     Private Sub CmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdit.Click
         ' If editico.ico is missing from the startup folder, this throws before the dialog opens.
-        FrmSaveBill.Icon = New Icon(Application.StartupPath & "\editico.ico")
+        Set_Dialog_Icon(FrmSaveBill, "\editico.ico")
         With V_Bill_ClientDataGridView
             ' Cell 9 of the selected row is read as commentclient, the tenth grid column.
             FrmSaveBill.TxtComment.Text = .SelectedCells(9).Value.ToString

@@ -221,7 +221,7 @@ Public Class FrmClient
     Private Sub CmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAdd.Click
         FrmSaveClient.CmdSave.Tag = "ADD"
         ' The icon file is read from the program folder and throws if it is missing.
-        FrmSaveClient.Icon = New Icon(Application.StartupPath & "\addico.ico")
+        Set_Dialog_Icon(FrmSaveClient, "\addico.ico")
 
         ' This text is never parsed when adding; only the EDIT path converts TxtCodeClient.
         FrmSaveClient.TxtCodeClient.Text = "Code automatique"
@@ -240,7 +240,7 @@ Public Class FrmClient
         FrmSaveClient.ShowDialog()
     End Sub
     Private Sub CmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdit.Click
-        FrmSaveClient.Icon = New Icon(Application.StartupPath & "\editico.ico")
+        Set_Dialog_Icon(FrmSaveClient, "\editico.ico")
 
         With TblClientDataGridView
             ' SelectedCells indexes assume the grid's column order: 0 code, 1 name, 2 address, 3

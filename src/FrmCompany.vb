@@ -230,7 +230,7 @@ Public Class FrmCompany
 
     Private Sub CmdAdd_Click(sender As System.Object, e As System.EventArgs) Handles CmdAdd.Click
         FrmSaveCompany.CmdSave.Tag = "ADD"
-        FrmSaveCompany.Icon = New Icon(Application.StartupPath & "\addico.ico")
+        Set_Dialog_Icon(FrmSaveCompany, "\addico.ico")
 
         ' The code field is editable only when adding. On edit it is the WHERE key and stays
         ' disabled.
@@ -252,7 +252,7 @@ Public Class FrmCompany
     End Sub
 
     Private Sub CmdEdit_Click(sender As System.Object, e As System.EventArgs) Handles CmdEdit.Click
-        FrmSaveCompany.Icon = New Icon(Application.StartupPath & "\editico.ico")
+        Set_Dialog_Icon(FrmSaveCompany, "\editico.ico")
         FrmSaveCompany.Cod_socTextBox.Enabled = False
         With TblSocieteDataGridView
             ' Cells are read by position, matching the grid column order: code, label, address,

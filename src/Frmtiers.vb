@@ -149,7 +149,7 @@ Partial Public Class Frmtiers
     Private Sub CmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAdd.Click
         FrmSaveTiers.CmdSave.Tag = "ADD"
         ' The icon file is loaded from the application's startup folder at every click.
-        FrmSaveTiers.Icon = New Icon(Application.StartupPath & "\addico.ico")
+        Set_Dialog_Icon(FrmSaveTiers, "\addico.ico")
         FrmSaveTiers.TxtCodeTiers.Text = "Code automatique"
         FrmSaveTiers.TxtLibelle.Text = Nothing
         FrmSaveTiers.Text = "Ajouter"
@@ -158,7 +158,7 @@ Partial Public Class Frmtiers
 
     'permet modification d'un Tiers
     Private Sub CmdEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEdit.Click
-        FrmSaveTiers.Icon = New Icon(Application.StartupPath & "\editico.ico")
+        Set_Dialog_Icon(FrmSaveTiers, "\editico.ico")
         With TblTierDataGridView
             FrmSaveTiers.TxtCodeTiers.Text = .SelectedCells(0).Value.ToString
             FrmSaveTiers.TxtLibelle.Text = .SelectedCells(1).Value.ToString
