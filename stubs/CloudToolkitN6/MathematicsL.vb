@@ -1,6 +1,6 @@
 ' Stands in for the module CloudToolkitN6.MathematicsL of the CloudToolkitN6.dll control library,
 ' which is not available here: the amount-in-words routine EnTexte and the two variables the
-' callers reset. Written from its callers: FrmPrintBill.2.vb (Envoyer), FrmPrintBill.4.vb
+' callers reset. Written from its callers: FrmPrintBill.Print.vb (Envoyer), FrmPrintBill.Series.vb
 ' (Envoyer_Multi_Bill) and FrmMntMultiBill.vb (Envoyer).
 
 Namespace Global.CloudToolkitN6
