@@ -313,13 +313,13 @@ Public Class FrmAgency
     Private Sub AnimationPendu(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         ' Refresh forces the Paint handler to run on each tick of the 35 ms timer.
         EtiPendu.Refresh()
-        a = a + 1
+        GradientAngle = GradientAngle + 1
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rect As Rectangle = New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         ' The brush covers the whole picture box so the gradient spans the drawn text.
         Using lgbrush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical), fnt As New Font("Calibri", 38, FontStyle.Bold)
-            lgbrush.RotateTransform(a)
+            lgbrush.RotateTransform(GradientAngle)
             ' Dessiner la chaine
             e.Graphics.DrawString("Agences", fnt, lgbrush, 0, 0)
         End Using

@@ -79,14 +79,14 @@ Public Class FrmBill
     ''' </summary>
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        ClassCon.a += 1
+        ClassCon.GradientAngle += 1
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Using brush As New Drawing2D.LinearGradientBrush(rect, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical)
             ' The gradient is rotated by the counter, so the banner colors turn a little on every
             ' repaint.
-            brush.RotateTransform(ClassCon.a)
+            brush.RotateTransform(ClassCon.GradientAngle)
             Using fnt As New Font("Calibri", 38, FontStyle.Bold)
                 e.Graphics.DrawString("Lettres de change", fnt, brush, 0, 0)
             End Using

@@ -74,14 +74,14 @@ Public Class FrmBillClient
     ''' </summary>
     Private Sub AnimationPendu(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         Me.EtiPendu.Refresh()
-        ClassCon.a += 1
+        ClassCon.GradientAngle += 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As Object, ByVal e As PaintEventArgs) Handles EtiPendu.Paint
         Dim rec As Rectangle = New Rectangle(0, 0, Me.EtiPendu.Width, Me.EtiPendu.Height)
         Dim brushColor As New System.Drawing.Drawing2D.LinearGradientBrush(rec, Color.White, Color.Red, LinearGradientMode.Vertical)
         ' The angle is in degrees and comes from the counter that the timer advances.
-        brushColor.RotateTransform(ClassCon.a)
+        brushColor.RotateTransform(ClassCon.GradientAngle)
         Dim myfont = New Font("Calibri", 38, FontStyle.Bold)
         e.Graphics.DrawString("Lettres de change", myfont, brushColor, 0, 0)
         myfont.Dispose()

@@ -314,12 +314,12 @@ Public Class FrmClient
         ' Refresh forces a repaint every 35 ms tick; the incremented counter is the rotation angle
         ' used in the Paint handler.
         EtiPendu.Refresh()
-        ClassCon.a += 1
+        ClassCon.GradientAngle += 1
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim Rectangle As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Using Brush As New LinearGradientBrush(Rectangle, Color.White, Color.Red, LinearGradientMode.Vertical), PenduFont As New Font("Calibri", 38, FontStyle.Bold)
-            Brush.RotateTransform(ClassCon.a)
+            Brush.RotateTransform(ClassCon.GradientAngle)
             e.Graphics.DrawString("Clients", PenduFont, Brush, 0, 0)
         End Using
         e.Graphics.RotateTransform(-90)

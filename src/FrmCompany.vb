@@ -342,14 +342,14 @@ Public Class FrmCompany
         Me.EtiPendu.Refresh()
         ' Each tick (35 ms) increases the angle used by Rafraichisement to rotate the title
         ' gradient.
-        a = a + 1
+        GradientAngle = GradientAngle + 1
     End Sub
 
     Private Sub Rafraichisement(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim r1 As Rectangle = New Rectangle(0, 0, Me.EtiPendu.Width, Me.EtiPendu.Height)
         Using r2 As New LinearGradientBrush(r1, Color.White, Color.Red, LinearGradientMode.Vertical), f As New Font("Calibri", 38.0F, FontStyle.Bold)
             ' The brush, not the text, is rotated, so the colours sweep while the text stays put.
-            r2.RotateTransform(a)
+            r2.RotateTransform(GradientAngle)
             e.Graphics.DrawString("Société", f, r2, 0.0F, 0.0F)
         End Using
         e.Graphics.RotateTransform(-90.0F)

@@ -253,13 +253,13 @@ Public Class FrmUsers
 
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
-        a += 1
+        GradientAngle += 1
     End Sub
 
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Using brush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical)
-            brush.RotateTransform(a)
+            brush.RotateTransform(GradientAngle)
             Using fnt As New Font("Calibri", 38, FontStyle.Bold)
                 e.Graphics.DrawString("Utilisateurs", fnt, brush, 0, 0)
             End Using

@@ -227,12 +227,12 @@ Partial Public Class Frmtiers
     Private Sub AnimationPendu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerAffichage.Tick
         EtiPendu.Refresh()
         ' The title gradient turns by one more degree on every 35 ms tick.
-        a += 1
+        GradientAngle += 1
     End Sub
     Private Sub Rafraichisement(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
         Dim Rect As New Rectangle(0, 0, EtiPendu.Width, EtiPendu.Height)
         Using degrader As Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(Rect, Color.White, Color.Red, Drawing2D.LinearGradientMode.Vertical), police As New Font("Calibri", 34, FontStyle.Bold)
-            degrader.RotateTransform(a)
+            degrader.RotateTransform(GradientAngle)
             e.Graphics.DrawString("Bénéficiaires", police, degrader, 0, 0)
         End Using
         e.Graphics.RotateTransform(-90)

@@ -16,7 +16,7 @@ Namespace Bn.Classes
         Public strGlobalXY() As String = {"0", "0"}
         Public LastAgency As Integer
         Public LastTier As Integer
-        Public a As Integer
+        Public GradientAngle As Integer
         Public StrMnt As String
         Public StrLetter As String
         Public StrDateEch As String
