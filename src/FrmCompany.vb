@@ -346,11 +346,11 @@ Public Class FrmCompany
     End Sub
 
     Private Sub Rafraichisement(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles EtiPendu.Paint
-        Dim r1 As Rectangle = New Rectangle(0, 0, Me.EtiPendu.Width, Me.EtiPendu.Height)
-        Using r2 As New LinearGradientBrush(r1, Color.White, Color.Red, LinearGradientMode.Vertical), f As New Font("Calibri", 38.0F, FontStyle.Bold)
+        Dim rect As Rectangle = New Rectangle(0, 0, Me.EtiPendu.Width, Me.EtiPendu.Height)
+        Using brush As New LinearGradientBrush(rect, Color.White, Color.Red, LinearGradientMode.Vertical), f As New Font("Calibri", 38.0F, FontStyle.Bold)
             ' The brush, not the text, is rotated, so the colours sweep while the text stays put.
-            r2.RotateTransform(GradientAngle)
-            e.Graphics.DrawString("Société", f, r2, 0.0F, 0.0F)
+            brush.RotateTransform(GradientAngle)
+            e.Graphics.DrawString("Société", f, brush, 0.0F, 0.0F)
         End Using
         e.Graphics.RotateTransform(-90.0F)
 

@@ -175,14 +175,14 @@ Partial Public Class FrmPrintBill
             End If
         End If
         Dim nombreJours As Integer
-        Dim U As Date
-        Dim T As Date
+        Dim DateBill As Date
+        Dim DateEch As Date
         Try
             ' Going through the short date string drops the time of day, so the count is in whole
             ' days. A due date before the issue date is rejected, while the same day is allowed.
-            U = CDate(Me.DTPDate.Value.ToShortDateString)
-            T = CDate(Me.DTPEch.Value.ToShortDateString)
-            nombreJours = T.Subtract(U).TotalDays
+            DateBill = CDate(Me.DTPDate.Value.ToShortDateString)
+            DateEch = CDate(Me.DTPEch.Value.ToShortDateString)
+            nombreJours = DateEch.Subtract(DateBill).TotalDays
             If nombreJours < 0 Then
                 MsgBox("Vérifier la date", MsgBoxStyle.Information, My.Application.Info.Title)
                 Me.DTPDate.Focus()
