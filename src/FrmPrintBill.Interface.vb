@@ -34,21 +34,21 @@ Partial Public Class FrmPrintBill
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Try
             ' Odd ticks show red and even ticks show green.
-            Check_Empty_Count += 1
-            If Check_Empty = 0 Then
+            Flash_Count += 1
+            If Flash_Phase = 0 Then
                 LblInterface.ForeColor = Color.Red
-                Check_Empty = 1
+                Flash_Phase = 1
             Else
-                Check_Empty = 0
+                Flash_Phase = 0
                 LblInterface.ForeColor = Color.Green
             End If
 
             ' After 30 ticks the label settles on blue. The count is reset so the next text change
-            ' gets a full 30 ticks; 30 is even, so Check_Empty is back to 0 and the next flash
+            ' gets a full 30 ticks; 30 is even, so Flash_Phase is back to 0 and the next flash
             ' starts red again.
-            If Check_Empty_Count = 30 Then
+            If Flash_Count = 30 Then
                 Timer2.Stop()
-                Check_Empty_Count = 0
+                Flash_Count = 0
                 LblInterface.ForeColor = Color.Blue
             End If
         Catch ex As Exception

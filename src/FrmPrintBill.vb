@@ -74,6 +74,6 @@ Partial Public Class FrmPrintBill
     ''' <summary>
     ''' These counters start at 0 and keep their values between calls until code resets them.
     ''' </summary>
-    Dim Check_Empty As Integer
-    Dim Check_Empty_Count As Integer
+    Dim Flash_Phase As Integer
+    Dim Flash_Count As Integer
 End Class

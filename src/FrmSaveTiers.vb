@@ -7,8 +7,8 @@ Public Class FrmSaveTiers
 
 
         'Vérifier le libellé de tiers
-        Dim BoolTest = Trim(TxtLibelle.Text)
-        If BoolTest = String.Empty Then
+        Dim Libelle = Trim(TxtLibelle.Text)
+        If Libelle = String.Empty Then
             ' The error icon appears at the text box's right edge, where this icon sits, so it is
             ' hidden while the error shows.
             PicMandatoryField2.Hide()
