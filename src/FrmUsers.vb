@@ -36,11 +36,8 @@ Public Class FrmUsers
                     cmd = Nothing
                     Dim codeutilisateur As String = Nothing
                     Try
-                        Dim query1 As OleDb.OleDbCommand
-                        query1 = mycommand
-                        query1.Connection = sqlcon
-                        query1.CommandText = "select @@IDENTITY"
-                        query1 = Nothing
+                        mycommand.Connection = sqlcon
+                        mycommand.CommandText = "select @@IDENTITY"
                         SQLread = mycommand.ExecuteReader
                         While SQLread.Read
                             codeutilisateur = SQLread(0).ToString
