@@ -69,7 +69,7 @@ Partial Public Class FrmPrintBill
         Dim temp As Decimal
         ' CDec follows the current culture, so a typed dot is turned into the culture's decimal
         ' separator before parsing.
-        temp = CDec(Replace(TxtMontant.Text.ToString, ".", Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, 1, -1, CompareMethod.Binary))
+        temp = CDec(Replace(TxtMontant.Text.ToString, ".", Sep, 1, -1, CompareMethod.Binary))
 
         FrmMultiBill.TxtMnt.Text = Decimal.Round(temp, 3).ToString("f3")
         FrmMultiBill.TxtDate.Text = DTPDate.Value.ToLongDateString
