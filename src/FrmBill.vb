@@ -101,8 +101,8 @@ Public Class FrmBill
     End Sub
 
     ''' <summary>
-    ''' Each item stores its column name in Tag for the filter. Code fields force the "=" button and
-    ''' disable the partial-match buttons.
+    ''' Each item stores its column name in Tag for the filter. Code fields and the amount force the
+    ''' "=" button and disable the partial-match buttons.
     ''' </summary>
     Private Sub CmbSearchBy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSearchBy.SelectedIndexChanged
         Select Case CmbSearchBy.SelectedIndex
@@ -114,10 +114,10 @@ Public Class FrmBill
                 EndWithRadioButton.Enabled = False
             Case 1 'Montant
                 CmbSearchBy.Tag = "mntbill"
-                ContainsRadioButton.Checked = True
-                StartWithRadioButton.Enabled = True
-                ContainsRadioButton.Enabled = True
-                EndWithRadioButton.Enabled = True
+                ContainsExactRadioButton.Checked = True
+                StartWithRadioButton.Enabled = False
+                ContainsRadioButton.Enabled = False
+                EndWithRadioButton.Enabled = False
             Case 2 'Id Bénéficaire
                 CmbSearchBy.Tag = "idtier"
                 ContainsExactRadioButton.Checked = True
@@ -144,10 +144,10 @@ Public Class FrmBill
                 EndWithRadioButton.Enabled = True
             Case 6 'Id User
                 CmbSearchBy.Tag = "iduser"
-                ContainsRadioButton.Checked = True
-                StartWithRadioButton.Enabled = True
-                ContainsRadioButton.Enabled = True
-                EndWithRadioButton.Enabled = True
+                ContainsExactRadioButton.Checked = True
+                StartWithRadioButton.Enabled = False
+                ContainsRadioButton.Enabled = False
+                EndWithRadioButton.Enabled = False
             Case 7 'Username
                 CmbSearchBy.Tag = "user_login"
                 ContainsRadioButton.Checked = True

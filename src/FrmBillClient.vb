@@ -111,10 +111,10 @@ Public Class FrmBillClient
                 EndWithRadioButton.Enabled = False
             Case 1
                 CmbSearchBy.Tag = "mntbill"
-                ContainsRadioButton.Checked = True
-                StartWithRadioButton.Enabled = True
-                ContainsRadioButton.Enabled = True
-                EndWithRadioButton.Enabled = True
+                ContainsExactRadioButton.Checked = True
+                StartWithRadioButton.Enabled = False
+                ContainsRadioButton.Enabled = False
+                EndWithRadioButton.Enabled = False
             Case 2
                 CmbSearchBy.Tag = "cod_client"
                 ContainsExactRadioButton.Checked = True
@@ -135,10 +135,10 @@ Public Class FrmBillClient
                 EndWithRadioButton.Enabled = True
             Case 5
                 CmbSearchBy.Tag = "iduser"
-                ContainsRadioButton.Checked = True
-                StartWithRadioButton.Enabled = True
-                ContainsRadioButton.Enabled = True
-                EndWithRadioButton.Enabled = True
+                ContainsExactRadioButton.Checked = True
+                StartWithRadioButton.Enabled = False
+                ContainsRadioButton.Enabled = False
+                EndWithRadioButton.Enabled = False
             Case 6
                 CmbSearchBy.Tag = "user_login"
                 ContainsRadioButton.Checked = True

@@ -56,6 +56,13 @@ Public Class HistoryTests
         Return Column(grid, "mntbill").Select(Function(v) CDec(v)).ToArray()
     End Function
 
+    ''' <summary>Chooses a search field; then whether "=" is checked and whether each partial-match
+    ''' button can be chosen.</summary>
+    Private Shared Function SearchOptions(ByVal search As ComboBox, ByVal field As Integer, ByVal exact As RadioButton, ByVal ParamArray partialMatch As RadioButton()) As Boolean()
+        search.SelectedIndex = field
+        Return {exact.Checked}.Concat(partialMatch.Select(Function(b) b.Enabled)).ToArray()
+    End Function
+
     ''' <summary>Clicks OK in the "Filtrage" dialog with one date, or with two.</summary>
     Private Shared Sub FilterDates(ByVal first As Date, Optional ByVal last As Date? = Nothing)
         Dim forms = PrintBill.My.MyProject.Forms
@@ -77,7 +84,7 @@ Public Class HistoryTests
     Public Sub Issuer_history_shows_the_company_bills_filters_searches_and_deletes()
         Dim all As Decimal() = Nothing, issued As Object() = Nothing, due As Object() = Nothing
         Dim oneDay As Decimal() = Nothing, between As Decimal() = Nothing, found As Decimal() = Nothing
-        Dim afterDelete As Decimal() = Nothing
+        Dim afterDelete As Decimal() = Nothing, codeOptions As Boolean()() = Nothing
         Dim texts = TestSupport.Dialogs(MsgBoxResult.Yes,
             Sub()
                 Dim main = MainWithBills()
@@ -100,6 +107,7 @@ Public Class HistoryTests
                     f.CmbSearchBy.SelectedIndex = 3 ' Bénéficiaire, "contient"
                     f.TxtSearch.Text = "rabel"
                     found = Amounts(grid)
+                    codeOptions = {1, 6}.Select(Function(i) SearchOptions(f.CmbSearchBy, i, f.ContainsExactRadioButton, f.StartWithRadioButton, f.ContainsRadioButton, f.EndWithRadioButton)).ToArray() ' Montant, Code Utilisateur
 
                     f.CmdRefresh.PerformClick()
                     Dim row = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDec(r.DataBoundItem("mntbill")) = 300D)
@@ -119,6 +127,7 @@ Public Class HistoryTests
         Assert.Equal({100D, 200.5D}, oneDay)
         Assert.Equal({300D, 400D}, between)
         Assert.Equal({200.5D, 400D}, found)
+        Assert.All(codeOptions, Sub(o) Assert.Equal({True, False, False, False}, o))
         Assert.Equal({100D, 200.5D, 400D}, afterDelete)
         Assert.Equal(New String() {"Etes-vous sûr que vous voulez supprimer la lettre de change ?",
                                    "Lettre de change supprimée avec succès"}, texts.ToArray())
@@ -129,7 +138,7 @@ Public Class HistoryTests
     <Fact>
     Public Sub Client_history_lists_the_company_client_bills_filters_and_searches_them()
         Dim all As Decimal() = Nothing, names As Object() = Nothing, between As Decimal() = Nothing
-        Dim byUser As Decimal() = Nothing, byBank As Decimal() = Nothing
+        Dim byUser As Decimal() = Nothing, byBank As Decimal() = Nothing, codeOptions As Boolean()() = Nothing
         Dim texts = TestSupport.Dialogs(MsgBoxResult.Ok,
             Sub()
                 TestSupport.FreshDatabase()
@@ -162,6 +171,7 @@ Public Class HistoryTests
                     f.CmbSearchBy.SelectedIndex = 4 ' Agence, "contient"
                     f.TxtSearch.Text = "ST"
                     byBank = Amounts(f.V_Bill_ClientDataGridView)
+                    codeOptions = {1, 5}.Select(Function(i) SearchOptions(f.CmbSearchBy, i, f.ContainsExactRadioButton, f.StartWithRadioButton, f.ContainsRadioButton, f.EndWithRadioButton)).ToArray() ' Montant, Code Utilisateur
                 Finally
                     f.Close()
                     main.Hide()
@@ -173,6 +183,7 @@ Public Class HistoryTests
         Assert.Equal({80D, 90D}, between)
         Assert.Equal({75.25D, 80D, 90D}, byUser)
         Assert.Equal({75.25D, 90D}, byBank)
+        Assert.All(codeOptions, Sub(o) Assert.Equal({True, False, False, False}, o))
     End Sub
 
     ''' <summary>The report window's grid and parameter lines, read while it is open.</summary>
